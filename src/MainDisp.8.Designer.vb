@@ -1,0 +1,62 @@
+Partial Class MainDisp
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents FileFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EndEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserUToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlarmHistoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MailMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpHToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VersionInformationVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChannelNameCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EVTColorAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents PasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParametersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommunicationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MailsendingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MailaddressToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConnectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintForm1 As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents CmbCH As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_MV1_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MV1_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MV1_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MV1_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_SV1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_PV1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_CT2_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_CT2_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_CT1_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_CT1_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MV2_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MV2_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MV2_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MV2_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_TIME2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MEMO As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MEMO1 As System.Windows.Forms.Label
+
+End Class

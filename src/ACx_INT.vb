@@ -63,6 +63,24 @@ Module ACx_INT
     Public Const ACK As Short = &H6S
     Public Const NAK As Short = &H15S
     Public Const ESC As Short = &H1BS
+    Public Const ACKN As String = Chr(ACK)
+    Public Const NACKN As String = Chr(NAK)
+
+    Public Enum CharASCII As Short
+        ACK = &H6S
+        NAK = &H15S
+    End Enum
+
+    ''' <summary>
+    ''' Item numbers that MakeTextdata shows for the chart's lines: SV, PV, MV1, MV2, running SV.
+    ''' </summary>
+    Public Enum DataKind
+        SV = 1
+        EU_V1 = 109
+        EU_V2 = 110
+        EU_V3 = 111
+        LAST_SV = 112
+    End Enum
     '-----ErroCode-----------------------------------------------
     Public Const ErrCode1 As Short = &H31S
     Public Const ErrCode2 As Short = &H32S

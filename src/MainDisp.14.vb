@@ -484,4 +484,10 @@ Partial Public Class MainDisp
     End Sub
 #End Region
 
+    Public Sub Display1LabelSet()
+    End Sub
+
+    Public Sub Display2LabelSet()
+    End Sub
+
 End Class

@@ -549,4 +549,10 @@ Partial Public Class MainDisp
     End Sub
 #End Region
 
+    Private Sub ScaleSet()
+    End Sub
+
+    Private Sub TraceParaSet()
+    End Sub
+
 End Class

@@ -604,4 +604,39 @@ Partial Public Class MainDisp
             End Sub
         End Class
     End Class
+    Public Sub WaitTime_2s()
+    End Sub
+
+#Region "CH選択"
+    ''' <summary>
+    ''' Maps a name of a unit list to its unit (the last match wins; no match keeps DevNo). A
+    ''' unit whose settings were not read in full yet is read now; then the views redraw.
+    ''' </summary>
+    Public Function ChosenUnit(ByVal Name As String, ByVal DevNo As Integer) As Integer
+        For i As Integer = 0 To 94
+            If Name = Chname(i) Then DevNo = i
+        Next
+        If Demoflg = False And SetDataRead(DevNo) = 0 And Devicechk(DevNo) <> 0 Then
+            ReadDisp.Show()
+            ReadDisp.Refresh()
+            Me.Enabled = False
+            SubDisp_Set.Enabled = False
+            Setdata_read(DevNo, 1, 0)
+            Me.Enabled = True
+            SubDisp_Set.Enabled = True
+            ReadDisp.Close()
+        End If
+        datachangeflg = True
+        Return DevNo
+    End Function
+
+    Private Sub CmbCH_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbCH.SelectedIndexChanged
+        SelCh = ChosenUnit(CmbCH.Text, SelCh)
+    End Sub
+
+    Private Sub CmbCH2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbCH2.SelectedIndexChanged
+        SelCh2 = ChosenUnit(CmbCH2.Text, SelCh2)
+    End Sub
+#End Region
+
 End Class

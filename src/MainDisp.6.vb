@@ -1,22 +1,6 @@
 Partial Public Class MainDisp
     Inherits System.Windows.Forms.Form
 
-    '表示データ番号
-    Private Const OUT1 As Integer = 5
-    Private Const OUT2 As Integer = 6
-    ''' <summary>
-    ''' EVT5 through EI4 have two uses. ReadPara uses them as ErrSW latch slots, and MainDispSet
-    ''' uses them as grid column numbers (UP is column 13, DOWN is column 14). Changing a value
-    ''' moves both.
-    ''' </summary>
-    Private Const EVT5 As Integer = 12
-    Private Const UP As Integer = 13
-    Private Const DOWN As Integer = 14
-    Private Const EI1 As Integer = 15
-    Private Const EI3 As Integer = 17
-    Private Const EI4 As Integer = 18
-
-
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     '【機能】  　　主画面Grid表示部でのデータ更新実行
     '【備考】      DevNo=機器番号

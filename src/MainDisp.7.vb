@@ -505,4 +505,7 @@ ERR_1:
 
     End Sub
 
+    Private Sub Mailpr(ByVal msg As String)
+    End Sub
+
 End Class

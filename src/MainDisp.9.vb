@@ -57,7 +57,7 @@ Partial Public Class MainDisp
 
             For nCNT = nSTCD To nEDCD
                 '仮設定値設定時
-                strSTCD = Right("0000" & Hex(CommandAdr(nCNT)), 4)
+                strSTCD = Strings.Right("0000" & Hex(CommandAdr(nCNT)), 4)
                 ' The device is addressed by Chr(32 + DevNo), so DevNo 1 sends "!" (code 33). Only
                 ' the first character of the reply is tested below.
                 strSF1 = ACx_INT.Sendcomm(Chr(32 + DevNo), " ", " ", strSTCD, "", 3)
@@ -66,7 +66,7 @@ Partial Public Class MainDisp
                 ' Every reply overwrites both status labels, so after the loop they show only the
                 ' last reply. The write below then replaces even that.
                 Select Case strLSW
-                    Case ACK
+                    Case Chr(ACK)
                         ToolStripStatusLabel2.Text = ""
                         ToolStripStatusLabel2.BackColor = Color.White
                         ToolStripStatusLabel1.Text = "OK"
@@ -74,7 +74,7 @@ Partial Public Class MainDisp
                         ' index, and the loop still goes on to the remaining ones.
                         ACx_INT.ReadDataSet(DevNo, strSF1, nCNT)
 
-                    Case NAK
+                    Case Chr(NAK)
                         ToolStripStatusLabel2.Text = ""
                         ToolStripStatusLabel2.BackColor = Color.White
                         ToolStripStatusLabel1.Text = "NG"
@@ -99,16 +99,16 @@ Partial Public Class MainDisp
         ' After all 25 reads, this sends "0001" with "P" to CommandAdr(108). Its reply is what the
         ' status bar shows when ReadPID returns.
         strWkSTR = "0001"
-        strSTCD = Right("0000" & Hex(CommandAdr(108)), 4)
+        strSTCD = Strings.Right("0000" & Hex(CommandAdr(108)), 4)
         strRD1 = ACx_INT.Sendcomm(Chr(32 + DevNo), " ", "P", strSTCD, strWkSTR, 3)
         strLSW = Mid(strRD1, 1, 1)
 
         Select Case strLSW
-            Case ACK
+            Case Chr(ACK)
                 ToolStripStatusLabel2.Text = ""
                 ToolStripStatusLabel2.BackColor = Color.White
                 ToolStripStatusLabel1.Text = "OK"
-            Case NAK
+            Case Chr(NAK)
                 ToolStripStatusLabel2.Text = ""
                 ToolStripStatusLabel2.BackColor = Color.White
                 ToolStripStatusLabel1.Text = "NG"
@@ -879,5 +879,8 @@ Partial Public Class MainDisp
 
 
 #End Region
+
+    Public Sub ItemDisplay3(ByVal DevNo As Integer)
+    End Sub
 
 End Class

@@ -21,7 +21,7 @@ Public Class SubDisp_AllLoadSave
         Dim Devno, Comno As Integer                                         ' Lord counter
         Dim LineNo As Integer
         Dim FileData As String
-        Dim Lord_i As String                                                ' Loop counter
+        Dim Lord_i As Integer                                               ' Loop counter
 
         ' Load is refused if any device has MonSTATUS1 bit &H2000 set, or has MonSTATUS2 bits
         ' &H1000 and &H2000 both set. DevNo and Devno are the same variable, since VB names ignore

@@ -58,7 +58,7 @@ Public Class SubDisp_LoadSave
     ''********************************************************************** ****
     Private Sub BtnLoad_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnLoad.Click
         Dim buf As String = ""
-        Dim FNum As String
+        Dim FNum As Integer
         Dim fileflg As String
         Dim StartLine As Integer
         ' These addresses are written to the unit first, one by one, before all other addresses;
@@ -259,9 +259,9 @@ Public Class SubDisp_LoadSave
         'RET_CHECK
         RetBuff = Strings.Left(Recbuf, 1)
 
-        If RetBuff = ACK Then
+        If RetBuff = Chr(ACK) Then
             ACx_INT.datachangeflg = True
-        ElseIf RetBuff = NAK Then
+        ElseIf RetBuff = Chr(NAK) Then
             ' A NAK with "5" as its third character shows GroupBox2 on the main display and beeps;
             ' the parameter is not sent again.
             If Mid(Recbuf, 3, 1) = "5" Then
@@ -322,7 +322,7 @@ Public Class SubDisp_LoadSave
 
                 'RET_CHECK
                 RetBuff = Strings.Left(Recbuf, 1)
-                If RetBuff = ACK Then
+                If RetBuff = Chr(ACK) Then
                     ' The response data is parsed as hex.
                     SetDevPara(DevCh, StartLine) = Val("&H" & ACx_INT.ACxCom.GetNData(Recbuf, 1))
                 Else

@@ -1563,6 +1563,8 @@ ErrHandler: 'USER-DEFINED ERROR HANDLER
                 ' Only the first present unit gets the full read of all rows and becomes SelCh.
                 ' The other units get just the seven rows read by StartdataRead.
                 Setdata_read(DevNo, wait, WaitCnt)
+                ' Back to the scan's end state, so that Timer1 writes Devicechk.dat first.
+                If CommState = DOMONITOR Then CommState = DOCHEK
                 SelCh = DevNo
                 Exit Do
             End If

@@ -170,7 +170,7 @@ Partial Public Class MainDisp
         _tabPageManager = New TabPageManager(TabControl5)
 
         ' When no value is saved, this reads "400".
-        Timeout = GetSetting("TALVILIO LORBEVIO", "VELDEVEX-AC001M", "Timeout", "400")
+        Timeout = GetSetting(REGNAME1, REGNAME2, "Timeout", "400")
         ' The timer is started last, after the grids, channel lists and timeout are set.
         Timer1.Enabled = True
 

@@ -2,8 +2,8 @@ Imports System.Activator
 Imports Microsoft.VisualBasic.PowerPacks
 
 ''' <summary>
-''' Dialog for the serial link settings. Values live in the user's registry under "TALVILIO TECHNOS"
-''' / "VELDEVEX-AC001M" and are shown by combo index, so each combo's item order must match the indices
+''' Dialog for the serial link settings. Values live in the user's registry under REGNAME1
+''' / REGNAME2 and are shown by combo index, so each combo's item order must match the indices
 ''' used below.
 ''' </summary>
 Public Class SubDisp_Com
@@ -29,7 +29,7 @@ Public Class SubDisp_Com
             CmbSend.SelectedIndex = 0
         Else
             '「Comm.ini」"PORT"項目からのレジストリー取得処理（CommPort変数に格納処理）
-            ACx_INT.CommPort = GetSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Port", "COM1")
+            ACx_INT.CommPort = GetSetting(REGNAME1, REGNAME2, "Port", "COM1")
             ' The registry holds the combo text written on OK, so each Case label must equal the
             ' item text exactly, e.g. "COM3" → index 2. An unknown value shows index 0, while
             ' ACx_INT.CommPort keeps the text as read.
@@ -55,7 +55,7 @@ Public Class SubDisp_Com
             End Select
 
             '「Comm.ini」"SPEED"項目からのレジストリー取得処理（Speed変数に格納処理）
-            ACx_INT.Speed = GetSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Speed", "9600")
+            ACx_INT.Speed = GetSetting(REGNAME1, REGNAME2, "Speed", "9600")
             Select Case ACx_INT.Speed
                 Case "9600"
                     CmbSpeed.SelectedIndex = 0
@@ -68,7 +68,7 @@ Public Class SubDisp_Com
             End Select
 
             '「Comm.ini」"DATABIT"項目からのレジストリー取得処理（Databit変数に格納処理）
-            ACx_INT.Databit = GetSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Databit", "7")
+            ACx_INT.Databit = GetSetting(REGNAME1, REGNAME2, "Databit", "7")
             Select Case ACx_INT.Databit
                 Case "7"
                     CmbDatabit.SelectedIndex = 0
@@ -79,7 +79,7 @@ Public Class SubDisp_Com
             End Select
 
             '「Comm.ini」"PARITY"項目からのレジストリー取得処理（Parity変数とParity_I変数に格納処理）
-            ACx_INT.Parity = GetSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Parity", "EVEN")
+            ACx_INT.Parity = GetSetting(REGNAME1, REGNAME2, "Parity", "EVEN")
             ' Parity_I uses EVEN=2, ODD=1, NONE=0, the same numbers as System.IO.Ports.Parity. The
             ' OK handler repeats this mapping, so both places must change together.
             Select Case ACx_INT.Parity
@@ -98,7 +98,7 @@ Public Class SubDisp_Com
             End Select
 
             '「Comm.ini」"STOPBIT"項目からのレジストリー取得処理（Stopbit変数に格納処理）
-            ACx_INT.Stopbit = GetSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Stopbit", "1")
+            ACx_INT.Stopbit = GetSetting(REGNAME1, REGNAME2, "Stopbit", "1")
             Select Case ACx_INT.Stopbit
                 Case "1"
                     CmbStopbit.SelectedIndex = 0
@@ -109,7 +109,7 @@ Public Class SubDisp_Com
             End Select
 
             '「Comm.ini」"TIMEOUT"項目からのレジストリー取得処理（Timeout変数に格納処理）
-            ACx_INT.Timeout = GetSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Timeout", "400")
+            ACx_INT.Timeout = GetSetting(REGNAME1, REGNAME2, "Timeout", "400")
             Select Case ACx_INT.Timeout
                 Case "100"
                     CmbTimeout.SelectedIndex = 0
@@ -144,7 +144,7 @@ Public Class SubDisp_Com
             End Select
 
             '「Comm.ini」"SEND"項目からのレジストリー取得処理（Send変数に格納処理）
-            ACx_INT.Send = GetSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Send", "0")
+            ACx_INT.Send = GetSetting(REGNAME1, REGNAME2, "Send", "0")
             Select Case ACx_INT.Send
                 Case "0"
                     CmbSend.SelectedIndex = 0
@@ -211,13 +211,13 @@ Public Class SubDisp_Com
                         ACx_INT.Demoflg = False
                         ' Saves the displayed text, not the index. Load compares against these
                         ' strings, so the resource item texts must keep the same spelling.
-                        SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Port", CmbPort.Text)
-                        SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Speed", CmbSpeed.Text)
-                        SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Databit", CmbDatabit.Text)
-                        SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Parity", CmbParity.Text)
-                        SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Stopbit", CmbStopbit.Text)
-                        SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Timeout", CmbTimeout.Text)
-                        SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Send", CmbSend.Text)
+                        SaveSetting(REGNAME1, REGNAME2, "Port", CmbPort.Text)
+                        SaveSetting(REGNAME1, REGNAME2, "Speed", CmbSpeed.Text)
+                        SaveSetting(REGNAME1, REGNAME2, "Databit", CmbDatabit.Text)
+                        SaveSetting(REGNAME1, REGNAME2, "Parity", CmbParity.Text)
+                        SaveSetting(REGNAME1, REGNAME2, "Stopbit", CmbStopbit.Text)
+                        SaveSetting(REGNAME1, REGNAME2, "Timeout", CmbTimeout.Text)
+                        SaveSetting(REGNAME1, REGNAME2, "Send", CmbSend.Text)
 
                         ACx_INT.CommPort = CmbPort.Text
 
@@ -258,13 +258,13 @@ Public Class SubDisp_Com
                     ACx_INT.Demoflg = False
                     ' Reached when the demo box is hidden and demo mode is off. If demo mode is
                     ' already on, OK saves nothing.
-                    SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Port", CmbPort.Text)
-                    SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Speed", CmbSpeed.Text)
-                    SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Databit", CmbDatabit.Text)
-                    SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Parity", CmbParity.Text)
-                    SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Stopbit", CmbStopbit.Text)
-                    SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Timeout", CmbTimeout.Text)
-                    SaveSetting("TALVILIO TECHNOS", "VELDEVEX-AC001M", "Send", CmbSend.Text)
+                    SaveSetting(REGNAME1, REGNAME2, "Port", CmbPort.Text)
+                    SaveSetting(REGNAME1, REGNAME2, "Speed", CmbSpeed.Text)
+                    SaveSetting(REGNAME1, REGNAME2, "Databit", CmbDatabit.Text)
+                    SaveSetting(REGNAME1, REGNAME2, "Parity", CmbParity.Text)
+                    SaveSetting(REGNAME1, REGNAME2, "Stopbit", CmbStopbit.Text)
+                    SaveSetting(REGNAME1, REGNAME2, "Timeout", CmbTimeout.Text)
+                    SaveSetting(REGNAME1, REGNAME2, "Send", CmbSend.Text)
 
                     ACx_INT.CommPort = CmbPort.Text
 

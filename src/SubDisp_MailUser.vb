@@ -27,7 +27,7 @@ Public Class SubDisp_MailUser
             MailPass = TxtPassword.Text         ' パスワード
             If Demoflg = False Then
                 ' The password goes to the user's settings, not into MailUser.dat.
-                Call SaveSetting("TALVILIO LORBEVIO", "VELDEVEX-AC001M", "MailPass", TxtPassword.Text)
+                Call SaveSetting(REGNAME1, REGNAME2, "MailPass", TxtPassword.Text)
                 Dim fileNo As Integer
                 Dim attr1, attr2 As FileAttribute
                 ' Each save leaves the file read-only, so the flag is cleared before overwriting.

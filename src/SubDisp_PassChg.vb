@@ -11,7 +11,7 @@ Public Class SubDisp_PassChg
                 '正しいパスワードの場合
                 '新パスワードをレジストリに登録
                 If Demoflg = False Then
-                    SaveSetting("TALVILIO LORBEVIO", "VELDEVEX-AC001M", "Password", TxtNewpass1.Text)
+                    SaveSetting(REGNAME1, REGNAME2, "Password", TxtNewpass1.Text)
                 End If
                 ACxPass = TxtNewpass1.Text
 

@@ -1,24 +1,44 @@
+Imports System.Collections.Concurrent
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs a test body on a thread of its own, as the program's one UI thread: each run gets its
-''' own default form instances. Exceptions come back to the test.
+''' Runs test bodies on one thread kept for them all, as the program's one UI thread. Each body
+''' ends with the program's windows disposed, so the next one gets new default instances.
+''' Exceptions come back to the test.
 ''' </summary>
 Public Module UI
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private UIThread As Thread
+
     Public Sub Run(ByVal body As Action)
+        If UIThread Is Nothing Then
+            UIThread = New Thread(Sub()
+                                      For Each a As Action In Work.GetConsumingEnumerable()
+                                          a()
+                                      Next
+                                  End Sub)
+            UIThread.IsBackground = True
+            UIThread.SetApartmentState(ApartmentState.STA)
+            UIThread.Start()
+        End If
         Dim failure As Exception = Nothing
-        Dim t As New Thread(Sub()
-                                Try
-                                    body()
-                                Catch ex As Exception
-                                    failure = ex
-                                End Try
-                            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        t.Join()
+        Using done As New ManualResetEvent(False)
+            Work.Add(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                 f.Dispose()
+                             Next
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.WaitOne()
+        End Using
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 

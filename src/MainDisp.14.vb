@@ -484,10 +484,40 @@ Partial Public Class MainDisp
     End Sub
 #End Region
 
+    ''' <summary>The layout whose captions the program tab shows: 0 none yet, 1 memory, 2 program.</summary>
+    Dim LabelMode As Integer
+
+    ''' <summary>Captions the program tab for memory mode (row 76 of SelCh2 not 1).</summary>
     Public Sub Display1LabelSet()
+        If LabelMode <> 1 Then
+            LabelSet("Memory", My.Resources.GrbStepmsg001)
+            LabelMode = 1
+        End If
     End Sub
 
+    ''' <summary>Captions the program tab for program mode (row 76 of SelCh2 is 1).</summary>
     Public Sub Display2LabelSet()
+        If LabelMode <> 2 Then
+            LabelSet("Step", My.Resources.GrbStepmsg002)
+            LabelMode = 2
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The eight step pages get Kind & "Tabmsg001" to "008"; step n (1 to 15) captions its first
+    ''' eleven rows 123 + 13 × (n - 1) + k with Kind & n & "msg" & k + 1.
+    ''' </summary>
+    Private Sub LabelSet(ByVal Kind As String, ByVal Title As String)
+        Dim Pages() As TabPage = {StepTabPage1, StepTabPage2, StepTabPage3, StepTabPage4, StepTabPage5, StepTabPage6, StepTabPage7, StepTabPage8}
+        For p As Integer = 0 To 7
+            Pages(p).Text = My.Resources.ResourceManager.GetString(Kind & "Tabmsg" & Format(p + 1, "000"))
+        Next
+        For n As Integer = 0 To 14
+            For k As Integer = 0 To 10
+                FindControlByFieldName(Me, "Lbl_PSet" & (123 + 13 * n + k)).Text = My.Resources.ResourceManager.GetString(Kind & Format(n + 1, "00") & "msg" & Format(k + 1, "000"))
+            Next
+        Next
+        TabPage28.Text = Title
     End Sub
 
 End Class

@@ -352,6 +352,33 @@ Error_Renamed:
 
     End Function
 
+    ''' <summary>
+    ''' The monitor (0) shows its units, the parameter (1) and program (2) tabs their unit's
+    ''' settings; a tab shown again is redrawn.
+    ''' </summary>
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        tabNo1 = TabControl1.SelectedIndex
+        ACx_INT.datachangeflg = True
+    End Sub
+
+    ''' <summary>
+    ''' Page tabNo2 shows the units 20 × tabNo2 to 20 × tabNo2 + 19: the bars are numbered anew
+    ''' and show again only for units present, and the rows past unit 94 are emptied.
+    ''' </summary>
+    Private Sub TabControl2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl2.SelectedIndexChanged
+        tabNo2 = TabControl2.SelectedIndex
+        For i As Integer = 0 To 19
+            BarGraphArray(i).Visible = False
+            If 20 * tabNo2 + i <= 94 Then
+                ACx_INT.tabNo2Flg(20 * tabNo2 + i) = True
+            Else
+                For cnt As Integer = 0 To 4
+                    DataGridView1.Rows(i).Cells(cnt).Value = ""
+                Next
+            End If
+        Next
+    End Sub
+
     Private Sub DisplaySelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.Click, RadioButton1.Click
         ' The table view hides bar graphs 0 to 19, so BarGraphArray needs at least 20 entries. The
         ' other button only hides the table and shows no graphs here.

@@ -880,7 +880,14 @@ Partial Public Class MainDisp
 
 #End Region
 
+    ''' <summary>
+    ''' The event input settings (rows 40 to 43) are shown only with the event input option
+    ''' (bit &amp;H1 of MonOPUSE, as MemorySet and the EI lamps read it) and the remote settings
+    ''' (rows 80 to 83) only with the remote option (bit &amp;H800, as the REM button).
+    ''' </summary>
     Public Sub ItemDisplay3(ByVal DevNo As Integer)
+        GrbEVTIn.Visible = (MonOPUSE(DevNo) And &H1) = &H1
+        GrbExternal.Visible = (MonOPUSE(DevNo) And &H800) = &H800
     End Sub
 
 End Class

@@ -12,9 +12,11 @@ Public Module Robot
         UI.Run(Sub()
                    Dim failure As Exception = Nothing
                    Dim timer As New Timer With {.Interval = 100}
+                   Dim Till As Date = Now.AddSeconds(180)
                    AddHandler timer.Tick, Sub()
                                               timer.Stop()
                                               Try
+                                                  If Now > Till Then Throw New TimeoutException("the program did not get there")
                                                   If stepFn() Then
                                                       monitorEnd = True
                                                       Return
@@ -39,6 +41,87 @@ Public Module Robot
                    If failure IsNot Nothing Then Throw failure
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Starts the program with no saved settings: on the stand-in line with the given units
+    ''' picked by hand, or in demo mode. Then the script acts on the main window; each condition
+    ''' it yields is waited for before it goes on.
+    ''' </summary>
+    Public Sub StartWith(ByVal units() As Integer, ByVal demo As Boolean, ByVal script As Func(Of MainDisp, IEnumerable(Of Func(Of Boolean))))
+        KeepingSettings(Sub()
+                            Dim stage As Integer = 0
+                            Dim it As IEnumerator(Of Func(Of Boolean)) = Nothing
+                            Dim cond As Func(Of Boolean) = Nothing
+                            RunMain(Function()
+                                        Select Case stage
+                                            Case 0
+                                                Dim com As SubDisp_Com = Shown(Of SubDisp_Com)()
+                                                If com IsNot Nothing Then
+                                                    com.CkbDemo.Checked = demo
+                                                    com.BtnOk.PerformClick()
+                                                    stage = 1
+                                                End If
+                                            Case 1
+                                                If Answer(If(demo, "No", "Yes")) Then stage = If(demo, 3, 2)
+                                            Case 2
+                                                Dim dev As SubDisp_Device = Shown(Of SubDisp_Device)()
+                                                If dev IsNot Nothing Then
+                                                    For Each u As Integer In units
+                                                        CType(dev.Controls("MyCheckBox" & u), CheckBox).Checked = True
+                                                    Next
+                                                    dev.BtnOK.PerformClick()
+                                                    stage = 3
+                                                End If
+                                            Case 3
+                                                Dim m As MainDisp = Shown(Of MainDisp)()
+                                                If m IsNot Nothing Then
+                                                    it = script(m).GetEnumerator()
+                                                    stage = 4
+                                                End If
+                                            Case 4
+                                                If cond IsNot Nothing AndAlso Not cond() Then Return False
+                                                If Not it.MoveNext() Then Return True
+                                                cond = it.Current
+                                        End Select
+                                        Return False
+                                    End Function)
+                        End Sub)
+    End Sub
+
+    ''' <summary>Types text into the shown input box and clicks OK; False if none is shown.</summary>
+    Public Function Typed(ByVal text As String) As Boolean
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso f.GetType() Is GetType(Form) Then
+                Dim box As TextBox = All(f).OfType(Of TextBox)().FirstOrDefault()
+                If box IsNot Nothing Then
+                    box.Text = text
+                    Click(f, "OK")
+                    Return True
+                End If
+            End If
+        Next
+        Return False
+    End Function
+
+    ''' <summary>The controls of a window, at every depth.</summary>
+    Public Function All(ByVal parent As Control) As IEnumerable(Of Control)
+        Dim found As New List(Of Control)
+        For Each c As Control In parent.Controls
+            found.Add(c)
+            found.AddRange(All(c))
+        Next
+        Return found
+    End Function
+
+    ''' <summary>Clicks the button with this text in a window.</summary>
+    Public Sub Click(ByVal f As Control, ByVal text As String)
+        All(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
+    End Sub
+
+    ''' <summary>The shown window whose type name has this part (a dialog of the platform).</summary>
+    Public Function Dialog(ByVal typeNamePart As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().FullName.Contains(typeNamePart))
+    End Function
 
     Public Sub ResetState()
         For Each a As Array In New Array() {Devicechk, SetDataRead, FirstData, ErrSW, MonSTATUS1, MonSTATUS2, MonOPUSE, SetData, SetData2}

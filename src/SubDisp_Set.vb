@@ -90,6 +90,7 @@ Public Class SubDisp_Set
     ''' </summary>
     Public Sub Tanei(ByVal DevNo As Integer)
         If Lists Is Nothing Then MakeLists()
+        MainDisp.Tanei(SelCh)
         For Each List As ListView In Lists
             For Each item As ListViewItem In List.Items
                 Dim Unit As Control = MainDisp.TabControl3.Controls.Find("Lbl_T" & Format(item.Tag, "000"), True).FirstOrDefault()

@@ -123,6 +123,32 @@ Public Module Robot
         Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().FullName.Contains(typeNamePart))
     End Function
 
+    ''' <summary>
+    ''' Acts on a dialog that the next step opens and waits in: every 100 ms act runs until it
+    ''' returns True.
+    ''' </summary>
+    Public Sub Later(ByVal act As Func(Of Boolean))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               If act() Then t.Dispose() Else t.Start()
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>The platform's file dialog: picks this file name and confirms.</summary>
+    Public Function PickFile(ByVal name As String) As Boolean
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso f.GetType().Namespace = "System.Windows.Forms" AndAlso All(f).OfType(Of ComboBox)().Any() Then
+                Dim box As ComboBox = All(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                box.Text = name
+                All(f).OfType(Of Button)().First(Function(b) {"Open", "Save", "OK"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+
     Public Sub ResetState()
         For Each a As Array In New Array() {Devicechk, SetDataRead, FirstData, ErrSW, MonSTATUS1, MonSTATUS2, MonOPUSE, SetData, SetData2}
             Array.Clear(a, 0, a.Length)

@@ -1,0 +1,168 @@
+Imports DALNELOR
+Imports DALNELOR.ACx_INT
+Imports ShinkoComm_V100
+
+Public Class SetTest
+
+    ' A double-click on the row of the settings window that shows row Row.
+    Private Shared Sub Activate(ByVal s As SubDisp_Set, ByVal Row As Integer)
+        For Each List As ListView In All(s).OfType(Of ListView)()
+            For Each item As ListViewItem In List.Items
+                If item.Tag = Row Then
+                    s.TabControl1.SelectedTab = CType(List.Parent, TabPage)
+                    Application.DoEvents()
+                    item.Selected = True
+                    GetType(ListView).GetMethod("OnItemActivate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(List, {EventArgs.Empty})
+                    Return
+                End If
+            Next
+        Next
+        Throw New ArgumentException("no row " & Row)
+    End Sub
+
+    <Fact>
+    Public Sub OptionAndTypedSettingsReachTheUnit()
+        Controller.Units(1).Registers(&HB0) = 0
+        Controller.Units(1).Registers(&H34) = 0
+        StartWith({0, 1}, False,
+                  Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
+                      m.ParametersToolStripMenuItem.PerformClick()
+                      Dim s As SubDisp_Set = Nothing
+                      Yield Function()
+                                s = Shown(Of SubDisp_Set)()
+                                Return s IsNot Nothing
+                            End Function
+                      s.CmbCH.SelectedIndex = 1
+                      Later(Function()
+                                Dim sd As SelectDisp = Shown(Of SelectDisp)()
+                                If sd Is Nothing Then Return False
+                                sd.MyRadioButtones(2).Checked = True
+                                sd.Button1.PerformClick()
+                                Return True
+                            End Function)
+                      Activate(s, 84)
+                      Yield Function() Controller.Units(1).Registers(&HB0) = 2
+                      Later(Function() Typed("2.5"))
+                      Activate(s, 25)
+                      Yield Function() Controller.Units(1).Registers(&H34) = 25
+                      Yield Function() s.ListView2.Items.Count > 0
+                  End Function)
+    End Sub
+
+    <Fact>
+    Public Sub ValueOutsideItsLimitsIsRefused()
+        Controller.Units(1).Registers(&H30) = 0
+        Controller.Units(1).Registers(&H31) = 1370
+        StartWith({1}, False,
+                  Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
+                      m.ParametersToolStripMenuItem.PerformClick()
+                      Dim s As SubDisp_Set = Nothing
+                      Yield Function()
+                                s = Shown(Of SubDisp_Set)()
+                                Return s IsNot Nothing
+                            End Function
+                      Dim refused As Boolean
+                      Later(Function() Typed("5000"))
+                      Later(Function()
+                                refused = Answer("OK")
+                                Return refused
+                            End Function)
+                      Activate(s, 22)
+                      Yield Function() refused
+                      Assert.Equal(1370S, SetData(1, Com_0031))
+                  End Function)
+        Assert.Equal(1370, Controller.Units(1).Registers(&H31))
+    End Sub
+
+    <Fact>
+    Public Sub LoadSaveCopiesAUnitsSettingsToAnother()
+        Dim file As String = AppFile("Setdata/test.tdf")
+        DeleteAppFile("Setdata/test.tdf")
+        Controller.Units(0).Registers(&H1110) = 777
+        Controller.Units(1).Registers(&H1110) = 0
+        StartWith({0, 1}, False,
+                  Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
+                      m.ParametersToolStripMenuItem.PerformClick()
+                      Yield Function() Shown(Of SubDisp_Set)() IsNot Nothing
+                      Shown(Of SubDisp_Set)().BtnLoadSave.PerformClick()
+                      Dim ls As SubDisp_LoadSave = Nothing
+                      Yield Function()
+                                ls = Shown(Of SubDisp_LoadSave)()
+                                Return ls IsNot Nothing
+                            End Function
+                      ls.CmbCH.SelectedIndex = 0
+                      Later(Function() PickFile(file))
+                      Later(Function() Answer("OK"))
+                      ls.BtnSave.PerformClick()
+                      Yield Function() IO.File.Exists(file)
+                      ls.CmbCH.SelectedIndex = 1
+                      Later(Function() Answer("Yes"))
+                      Later(Function() PickFile(file))
+                      Dim loaded As Boolean
+                      Later(Function()
+                                loaded = Answer("OK")
+                                Return loaded
+                            End Function)
+                      ls.BtnLoad.PerformClick()
+                      Yield Function() loaded
+                  End Function)
+        Assert.Equal(777, Controller.Units(1).Registers(&H1110))
+        DeleteAppFile("Setdata/test.tdf")
+    End Sub
+
+    <Fact>
+    Public Sub CopyCopiesAUnitsSettingsToAnother()
+        Controller.Units(0).Registers(&H1111) = 555
+        Controller.Units(1).Registers(&H1111) = 0
+        StartWith({0, 1}, False,
+                  Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
+                      m.ParametersToolStripMenuItem.PerformClick()
+                      Yield Function() Shown(Of SubDisp_Set)() IsNot Nothing
+                      Shown(Of SubDisp_Set)().BtnCopy.PerformClick()
+                      Dim cp As SubDisp_Copy = Nothing
+                      Yield Function()
+                                cp = Shown(Of SubDisp_Copy)()
+                                Return cp IsNot Nothing
+                            End Function
+                      cp.CmbCH.SelectedIndex = 0
+                      cp.CmbCH2.SelectedIndex = 1
+                      Later(Function() Answer("Yes"))
+                      Dim done As Boolean
+                      Later(Function()
+                                done = Answer("OK")
+                                Return done
+                            End Function)
+                      cp.BtnExe.PerformClick()
+                      Yield Function() done
+                  End Function)
+        Assert.Equal(555, Controller.Units(1).Registers(&H1111))
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordKeepsTheWindowClosed()
+        StartWith({0}, False,
+                  Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
+                      ACxPass = "secret"
+                      m.ParametersToolStripMenuItem.PerformClick()
+                      Dim p As SubDisp_Pass = Nothing
+                      Yield Function()
+                                p = Shown(Of SubDisp_Pass)()
+                                Return p IsNot Nothing
+                            End Function
+                      p.TxtPass.Text = "wrong"
+                      Dim told As Boolean
+                      Later(Function()
+                                told = Answer("OK")
+                                Return told
+                            End Function)
+                      p.BtnOK.PerformClick()
+                      Yield Function() told
+                      Assert.Null(Shown(Of SubDisp_Set)())
+                      p.TxtPass.Text = "secret"
+                      p.BtnOK.PerformClick()
+                      Yield Function() Shown(Of SubDisp_Set)() IsNot Nothing
+                      ACxPass = ""
+                  End Function)
+    End Sub
+
+End Class

@@ -549,10 +549,163 @@ Partial Public Class MainDisp
     End Sub
 #End Region
 
+#Region "ScaleSet"
+    ''' <summary>
+    ''' The plot's scale: Chart_YSH at the top and Chart_YSL at the bottom of its 250 pixels; the
+    ''' 27,000 X steps (45, 3 or 1 a sample by Chart_Xmode) over its 700 pixels.
+    ''' </summary>
     Private Sub ScaleSet()
+        MAXscal = Chart_YSH
+        MINscal = Chart_YSL
+        Fullscal = MAXscal - MINscal
+        Scaldot_Y = Fullscal / 250
+        Scaldot_X = 700 / PictureBox1.MaximumSize.Width
+    End Sub
+#End Region
+
+#Region "TraceParaSet"
+    ''' <summary>The trace and logging buttons and messages follow whether each is running.</summary>
+    Private Sub TraceParaSet()
+        If TraceStartflg Then
+            CmdTrace.Text = My.Resources.msg495
+            LblTraceMsg.Text = My.Resources.Tracemsg001
+        Else
+            CmdTrace.Text = My.Resources.msg494
+            LblTraceMsg.Text = My.Resources.Tracemsg004
+        End If
+        If LogStartflg Then
+            CmdLogging.Text = My.Resources.msg497
+            LblLogMsg.Text = My.Resources.Tracemsg002
+        Else
+            CmdLogging.Text = My.Resources.msg496
+            LblLogMsg.Text = My.Resources.Tracemsg005
+        End If
+    End Sub
+#End Region
+
+#Region "チャート操作"
+    Private Sub CmdTrace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdTrace.Click
+        TraceBtnflg = True
+        TraceSet()
+        TraceBtnflg = False
     End Sub
 
-    Private Sub TraceParaSet()
+    Private Sub CmdLogging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdLogging.Click
+        LogBtnflg = True
+        LoggingSet()
+        LogBtnflg = False
     End Sub
+
+    Private Sub CkbSynchro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkbSynchro.Click, CkbSynchro2.Click
+        Chart_Synchro = If(CkbSynchro.Checked, 1, 0)
+        Chart_Synchro2 = If(CkbSynchro2.Checked, 1, 0)
+        ChartSave()
+    End Sub
+
+    Private Sub Opt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Opt_01.Click, Opt_02.Click, Opt_03.Click
+        Chart_Xmode = Array.IndexOf(New RadioButton() {Opt_01, Opt_02, Opt_03}, sender)
+        ChartSave()
+    End Sub
+
+    ''' <summary>The interval in seconds between two samples (1 to 3600).</summary>
+    Private Sub Cmd_Time_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Time.Click
+        Dim Value As Integer
+        If AskValue(Cmd_Time.Text, Lbl_T2.Text, 1, 3600, Value) Then
+            Chart_Xtime = Value
+            Lbl_T2.Text = Chart_Xtime
+            ChartSave()
+        End If
+    End Sub
+
+    ''' <summary>The Y scale: its high and low (high above low) and its divisions (as many as
+    ''' the 250 pixels of the plot can draw).</summary>
+    Private Sub Cmd_Scale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_SH.Click, Cmd_SL.Click, Cmd_Division.Click
+        Dim Value As Integer
+        If sender Is Cmd_SH Then
+            If Not AskValue(Cmd_SH.Text, Lbl_High1.Text, Chart_YSL + 1, Short.MaxValue, Value) Then Exit Sub
+            Chart_YSH = Value
+        ElseIf sender Is Cmd_SL Then
+            If Not AskValue(Cmd_SL.Text, Lbl_Low1.Text, Short.MinValue, Chart_YSH - 1, Value) Then Exit Sub
+            Chart_YSL = Value
+        Else
+            If Not AskValue(Cmd_Division.Text, Lbl_Division1.Text, 1, 250, Value) Then Exit Sub
+            Chart_Y = Value
+        End If
+        Lbl_High1.Text = Chart_YSH
+        Lbl_Low1.Text = Chart_YSL
+        Lbl_Division1.Text = Chart_Y
+        ScaleSet()
+        ChartSave()
+        PictureBox1.Invalidate()
+    End Sub
+
+    ' A whole number typed in; False when cancelled or outside Low to High.
+    Private Function AskValue(ByVal Caption As String, ByVal Shown As String, ByVal Low As Integer, ByVal High As Integer, ByRef Value As Integer) As Boolean
+        Dim Typed As String = Trim(InputBox(Caption & " (" & Low & " - " & High & ")", Me.Text, Shown))
+        If Typed = "" Then Return False
+        If Not IsNumeric(Typed) OrElse Val(Typed) < Low OrElse Val(Typed) > High Then
+            Beep()
+            Return False
+        End If
+        Value = CInt(Val(Typed))
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Colour and on/off of SelCh's PV, SV, MV1 and MV2 line: a colour chosen switches the line on,
+    ''' a cancelled choice switches it off. The four files keep them for every unit.
+    ''' </summary>
+    Private Sub Cmd_Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Color1.Click, Cmd_Color2.Click, Cmd_Color3.Click, Cmd_Color4.Click
+        Dim Check() As Short
+        Dim Colors() As Integer
+        Dim Pens() As Color
+        Dim FileName As String
+        Select Case True
+            Case sender Is Cmd_Color1
+                Check = PVCheck : Colors = PVColor : Pens = PVco : FileName = ChartPVFile
+            Case sender Is Cmd_Color2
+                Check = SVCheck : Colors = SVColor : Pens = SVco : FileName = ChartSVFile
+            Case sender Is Cmd_Color3
+                Check = MVCheck : Colors = MVColor : Pens = MVco : FileName = ChartMVFile
+            Case Else
+                Check = MV2Check : Colors = MV2Color : Pens = MV2co : FileName = ChartMV2File
+        End Select
+        Using dlg As New ColorDialog
+            dlg.Color = Pens(SelCh)
+            If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                Check(SelCh) = 1
+                Colors(SelCh) = ColorTranslator.ToWin32(dlg.Color)
+                Pens(SelCh) = dlg.Color
+            Else
+                Check(SelCh) = 0
+            End If
+        End Using
+        CType(sender, Button).BackColor = If(Check(SelCh) = 1, Pens(SelCh), SystemColors.Control)
+        If Demoflg = False Then
+            Dim FileID As Integer = FreeFile()
+            FileOpen(FileID, FileName, OpenMode.Output)
+            For i As Integer = 0 To 94
+                WriteLine(FileID, Check(i), Colors(i))
+            Next
+            FileClose(FileID)
+        End If
+        PictureBox1.Invalidate()
+    End Sub
+
+    ''' <summary>ACDRChart.txt: the seven chart settings in the order Main reads them.</summary>
+    Private Sub ChartSave()
+        If Demoflg = True Then Exit Sub
+        Dim FileID As Integer = FreeFile()
+        FileOpen(FileID, DataFile1, OpenMode.Output)
+        Write(FileID, Chart_Xmode)
+        Write(FileID, Chart_Xtime)
+        Write(FileID, Chart_YSH)
+        Write(FileID, Chart_YSL)
+        Write(FileID, Chart_Y)
+        Write(FileID, Chart_Synchro)
+        Write(FileID, Chart_Synchro2)
+        FileClose(FileID)
+    End Sub
+#End Region
 
 End Class

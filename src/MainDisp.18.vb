@@ -335,6 +335,8 @@ Error_Renamed:
         AP_pass = Application.StartupPath()
 
         'カレントドライブ設定
+        ' Where paths have no drive letter (Mono), ChDrive fails and the path is used as it is.
+        On Error Resume Next
         ChDrive(My.Application.Info.DirectoryPath)
         ' This changes the process-wide current drive and directory, not just the path used here.
         ChDir(My.Application.Info.DirectoryPath)

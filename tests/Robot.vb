@@ -150,11 +150,12 @@ Public Module Robot
     End Function
 
     Public Sub ResetState()
-        For Each a As Array In New Array() {Devicechk, SetDataRead, FirstData, ErrSW, MonSTATUS1, MonSTATUS2, MonOPUSE, SetData, SetData2}
+        For Each a As Array In New Array() {Devicechk, SetDataRead, FirstData, ErrSW, MonSTATUS1, MonSTATUS2, MonOPUSE, SetData, SetData2,
+                                            Chname, ChTemp, MailUser, MailSelect, PVCheck, AlarmHistory}
             Array.Clear(a, 0, a.Length)
         Next
         Demoflg = False : DevFlg = False : AutoFlg = False : StepEnd = False : monitorEnd = False
-        WaitData = 0 : CommState = 0 : ReDevNo = 0 : ALMCnt = 0
+        WaitData = 0 : CommState = 0 : ReDevNo = 0 : ALMCnt = 0 : EVTColor_UP = -1
     End Sub
 
     ''' <summary>The shown window of the given type, or Nothing.</summary>

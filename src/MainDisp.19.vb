@@ -604,8 +604,79 @@ Partial Public Class MainDisp
             End Sub
         End Class
     End Class
+    ''' <summary>Waits about two seconds while the program keeps handling its events.</summary>
     Public Sub WaitTime_2s()
+        Dim Till As Date = Now.AddSeconds(2)
+        Do While Now < Till
+            Application.DoEvents()
+            System.Threading.Thread.Sleep(10)
+        Loop
     End Sub
+
+#Region "メニュー"
+    ''' <summary>File > Print: the main window, through PrintForm1, as the history window prints itself.</summary>
+    Private Sub PrintPToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPToolStripMenuItem.Click
+        PrintDialog1.PrinterSettings = New System.Drawing.Printing.PrinterSettings
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            PrintForm1.PrinterSettings.PrinterName = PrintDialog1.PrinterSettings.PrinterName
+            WaitTime_2s()
+            PrintForm1.PrinterSettings.DefaultPageSettings.Landscape = True
+            PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
+        End If
+    End Sub
+
+    Private Sub EndEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndEToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>Closing the main window ends the program: the timers stop and the port closes.</summary>
+    Private Sub MainDisp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Timer1.Enabled = False
+        TimerChart.Enabled = False
+        Monitor_end_err()
+    End Sub
+
+    Private Sub SubWindow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommunicationToolStripMenuItem.Click, ConnectedToolStripMenuItem.Click, EVTColorAToolStripMenuItem.Click, AlarmHistoryToolStripMenuItem.Click, MailaddressToolStripMenuItem.Click, MailsendingToolStripMenuItem.Click
+        Select Case True
+            Case sender Is CommunicationToolStripMenuItem
+                SubDisp_Com.Show()
+            Case sender Is ConnectedToolStripMenuItem
+                SubDisp_Device.Show()
+            Case sender Is EVTColorAToolStripMenuItem
+                SubDisp_EVTColor.Show()
+            Case sender Is AlarmHistoryToolStripMenuItem
+                SubDisp_History.Show()
+            Case sender Is MailaddressToolStripMenuItem
+                SubDisp_MailUser.Show()
+            Case Else
+                SubDisp_MailSelect.Show()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Settings > Channel name: renames the unit chosen in CmbCH, writes ACName.dat in the order
+    ''' Main reads it and renames it in the lists that show it.
+    ''' </summary>
+    Private Sub ChannelNameCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChannelNameCToolStripMenuItem.Click
+        Dim OldName As String = Chname(SelCh)
+        Dim NewName As String = Trim(InputBox(Replace(ChannelNameCToolStripMenuItem.Text, "&", ""), Me.Text, OldName))
+        If NewName = "" Or NewName = OldName Then Exit Sub
+        Chname(SelCh) = NewName
+        If Demoflg = False Then
+            Dim FileID As Integer = FreeFile()
+            FileOpen(FileID, NameOpenFile, OpenMode.Output)
+            For i As Integer = 0 To 94
+                WriteLine(FileID, Chname(i))
+            Next
+            FileClose(FileID)
+        End If
+        For Each List As ComboBox In New ComboBox() {CmbCH, CmbCH2, SubDisp_Set.CmbCH}
+            Dim Index As Integer = List.Items.IndexOf(OldName)
+            If Index >= 0 Then List.Items(Index) = NewName
+        Next
+        datachangeflg = True
+    End Sub
+#End Region
 
 #Region "CH選択"
     ''' <summary>

@@ -505,7 +505,19 @@ ERR_1:
 
     End Sub
 
+    ''' <summary>
+    ''' Mails msg by SMTP to the server MailUser(0), from MailUser(1) to MailUser(2), subject
+    ''' MailUser(3), body MailUser(4) then msg, logging in as MailUser(5) when one is set. A mail
+    ''' that can't be sent is dropped, so that the history is kept.
+    ''' </summary>
     Private Sub Mailpr(ByVal msg As String)
+        Try
+            Using Smtp As New System.Net.Mail.SmtpClient(ACx_INT.MailUser(0))
+                If ACx_INT.MailUser(5) <> "" Then Smtp.Credentials = New System.Net.NetworkCredential(ACx_INT.MailUser(5), ACx_INT.MailPass)
+                Smtp.Send(ACx_INT.MailUser(1), ACx_INT.MailUser(2), ACx_INT.MailUser(3), ACx_INT.MailUser(4) & vbCrLf & msg)
+            End Using
+        Catch ex As Exception
+        End Try
     End Sub
 
 End Class

@@ -96,4 +96,20 @@ Public Class StartTest
                         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PortDialogShowsTheSavedSettings()
+        KeepingSettings(Sub()
+                            SaveSetting(REGNAME1, REGNAME2, "Port", "COM3")
+                            SaveSetting(REGNAME1, REGNAME2, "Speed", "19200")
+                            UI.Run(Sub()
+                                       ResetState()
+                                       Dim com As New SubDisp_Com
+                                       com.Show()
+                                       Assert.Equal("COM3", com.CmbPort.Text)
+                                       Assert.Equal("19200", com.CmbSpeed.Text)
+                                       Assert.Equal("400", com.CmbTimeout.Text)
+                                   End Sub)
+                        End Sub)
+    End Sub
+
 End Class

@@ -127,8 +127,8 @@ Public Class SubDisp_AllLoadSave
                                     ' In demo mode, loaded values go straight into SetData and
                                     ' SetData2, and nothing is sent to a device.
                                     If Demoflg = True Then
-                                        SetData(Devno, Comno) = SetDevPara(Devno, Comno)
-                                        SetData2(Devno, Comno) = SetDevPara(Devno, Comno)
+                                        SetData(Devno, LoadADR(Comno)) = SetDevPara(Devno, LoadADR(Comno))
+                                        SetData2(Devno, LoadADR(Comno)) = SetDevPara(Devno, LoadADR(Comno))
                                         datachangeflg = True
                                     Else
                                         ' The nine LoadADR addresses are sent first, in the listed

@@ -111,6 +111,43 @@ Public Class SetTest
     End Sub
 
     <Fact>
+    Public Sub AllLoadSaveRestoresEveryUnit()
+        Dim file As String = AppFile("Setdata/all.tdf")
+        DeleteAppFile("Setdata/all.tdf")
+        Controller.Units(0).Registers(&H1112) = 444
+        Controller.Units(1).Registers(&H1112) = 333
+        StartWith({0, 1}, False,
+                  Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
+                      m.ParametersToolStripMenuItem.PerformClick()
+                      Yield Function() Shown(Of SubDisp_Set)() IsNot Nothing
+                      Shown(Of SubDisp_Set)().BtnAllLoadSave.PerformClick()
+                      Dim all As SubDisp_AllLoadSave = Nothing
+                      Yield Function()
+                                all = Shown(Of SubDisp_AllLoadSave)()
+                                Return all IsNot Nothing
+                            End Function
+                      Later(Function() PickFile(file))
+                      Later(Function() Answer("OK"))
+                      all.BtnSave.PerformClick()
+                      Yield Function() IO.File.Exists(file)
+                      Controller.Units(0).Registers(&H1112) = 0
+                      Controller.Units(1).Registers(&H1112) = 0
+                      Later(Function() Answer("Yes"))
+                      Later(Function() PickFile(file))
+                      Dim loaded As Boolean
+                      Later(Function()
+                                loaded = Answer("OK")
+                                Return loaded
+                            End Function)
+                      all.BtnLoad.PerformClick()
+                      Yield Function() loaded
+                  End Function)
+        Assert.Equal(444, Controller.Units(0).Registers(&H1112))
+        Assert.Equal(333, Controller.Units(1).Registers(&H1112))
+        DeleteAppFile("Setdata/all.tdf")
+    End Sub
+
+    <Fact>
     Public Sub CopyCopiesAUnitsSettingsToAnother()
         Controller.Units(0).Registers(&H1111) = 555
         Controller.Units(1).Registers(&H1111) = 0

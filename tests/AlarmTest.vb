@@ -68,6 +68,14 @@ Public Class AlarmTest
                       h.Button1.PerformClick()
                       Assert.Equal(0, ALMCnt)
                       Assert.Equal("", h.DataGridView1.Rows(0).Cells(3).Value)
+                      Later(Function()
+                                Dim f As Form = Dialog("CommonDialog")
+                                If f Is Nothing Then Return False
+                                All(f).OfType(Of Button)().First(Function(b) {"OK", "Print"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+                                Return True
+                            End Function)
+                      m.PrintPToolStripMenuItem.PerformClick()
+                      Yield Function() IO.Directory.GetFiles(pdfs, "*.pdf").Length = before + 2
                   End Function)
         Dim pdf As String = IO.Directory.GetFiles(pdfs, "*.pdf").OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last()
         Threading.Thread.Sleep(2000)

@@ -53,10 +53,7 @@ Public Class AlarmTest
                       Yield Function() ALMCnt = 1
                       m.AlarmHistoryToolStripMenuItem.PerformClick()
                       Dim h As SubDisp_History = Nothing
-                      Yield Function()
-                                h = Shown(Of SubDisp_History)()
-                                Return h IsNot Nothing
-                            End Function
+                      Yield Opened(Of SubDisp_History)(Sub(f) h = f)
                       Later(Function()
                                 Dim f As Form = Dialog("CommonDialog")
                                 If f Is Nothing Then Return False

@@ -36,10 +36,7 @@ Public Class MenuTest
               Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
                   m.UserUnitToolStripMenuItem.PerformClick()
                   Dim t As SubDisp_Temperature = Nothing
-                  Yield Function()
-                            t = Shown(Of SubDisp_Temperature)()
-                            Return t IsNot Nothing
-                        End Function
+                  Yield Opened(Of SubDisp_Temperature)(Sub(f) t = f)
                   t.TxtTemp.Text = "bar"
                   t.BtnOK.PerformClick()
                   Assert.Equal("bar", ChTemp(0))
@@ -56,10 +53,7 @@ Public Class MenuTest
               Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
                   m.EVTColorAToolStripMenuItem.PerformClick()
                   Dim c As SubDisp_EVTColor = Nothing
-                  Yield Function()
-                            c = Shown(Of SubDisp_EVTColor)()
-                            Return c IsNot Nothing
-                        End Function
+                  Yield Opened(Of SubDisp_EVTColor)(Sub(f) c = f)
                   Later(Function()
                             Dim f As Form = Dialog("CommonDialog")
                             If f Is Nothing Then Return False
@@ -82,19 +76,13 @@ Public Class MenuTest
               Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
                   m.MailaddressToolStripMenuItem.PerformClick()
                   Dim u As SubDisp_MailUser = Nothing
-                  Yield Function()
-                            u = Shown(Of SubDisp_MailUser)()
-                            Return u IsNot Nothing
-                        End Function
+                  Yield Opened(Of SubDisp_MailUser)(Sub(f) u = f)
                   u.TxtSMTP.Text = "127.0.0.1"
                   u.TxtTrAdress.Text = "operator@example.com"
                   u.BtnOK.PerformClick()
                   m.MailsendingToolStripMenuItem.PerformClick()
                   Dim s As SubDisp_MailSelect = Nothing
-                  Yield Function()
-                            s = Shown(Of SubDisp_MailSelect)()
-                            Return s IsNot Nothing
-                        End Function
+                  Yield Opened(Of SubDisp_MailSelect)(Sub(f) s = f)
                   CType(s.Controls("MyCheckBox7"), CheckBox).Checked = True
                   s.BtnOK.PerformClick()
               End Function,

@@ -158,6 +158,15 @@ Public Module Robot
         WaitData = 0 : CommState = 0 : ReDevNo = 0 : ALMCnt = 0 : EVTColor_UP = -1
     End Sub
 
+    ''' <summary>A condition met once a window of the given type is shown; found gets it.</summary>
+    Public Function Opened(Of T As Form)(ByVal found As Action(Of T)) As Func(Of Boolean)
+        Return Function()
+                   Dim f As T = Shown(Of T)()
+                   If f IsNot Nothing Then found(f)
+                   Return f IsNot Nothing
+               End Function
+    End Function
+
     ''' <summary>The shown window of the given type, or Nothing.</summary>
     Public Function Shown(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)

@@ -28,10 +28,7 @@ Public Class SetTest
                   Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
                       m.ParametersToolStripMenuItem.PerformClick()
                       Dim s As SubDisp_Set = Nothing
-                      Yield Function()
-                                s = Shown(Of SubDisp_Set)()
-                                Return s IsNot Nothing
-                            End Function
+                      Yield Opened(Of SubDisp_Set)(Sub(f) s = f)
                       s.CmbCH.SelectedIndex = 1
                       Later(Function()
                                 Dim sd As SelectDisp = Shown(Of SelectDisp)()
@@ -57,10 +54,7 @@ Public Class SetTest
                   Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
                       m.ParametersToolStripMenuItem.PerformClick()
                       Dim s As SubDisp_Set = Nothing
-                      Yield Function()
-                                s = Shown(Of SubDisp_Set)()
-                                Return s IsNot Nothing
-                            End Function
+                      Yield Opened(Of SubDisp_Set)(Sub(f) s = f)
                       Dim refused As Boolean
                       Later(Function() Typed("5000"))
                       Later(Function()
@@ -86,10 +80,7 @@ Public Class SetTest
                       Yield Function() Shown(Of SubDisp_Set)() IsNot Nothing
                       Shown(Of SubDisp_Set)().BtnLoadSave.PerformClick()
                       Dim ls As SubDisp_LoadSave = Nothing
-                      Yield Function()
-                                ls = Shown(Of SubDisp_LoadSave)()
-                                Return ls IsNot Nothing
-                            End Function
+                      Yield Opened(Of SubDisp_LoadSave)(Sub(f) ls = f)
                       ls.CmbCH.SelectedIndex = 0
                       Later(Function() PickFile(file))
                       Later(Function() Answer("OK"))
@@ -122,10 +113,7 @@ Public Class SetTest
                       Yield Function() Shown(Of SubDisp_Set)() IsNot Nothing
                       Shown(Of SubDisp_Set)().BtnAllLoadSave.PerformClick()
                       Dim all As SubDisp_AllLoadSave = Nothing
-                      Yield Function()
-                                all = Shown(Of SubDisp_AllLoadSave)()
-                                Return all IsNot Nothing
-                            End Function
+                      Yield Opened(Of SubDisp_AllLoadSave)(Sub(f) all = f)
                       Later(Function() PickFile(file))
                       Later(Function() Answer("OK"))
                       all.BtnSave.PerformClick()
@@ -157,10 +145,7 @@ Public Class SetTest
                       Yield Function() Shown(Of SubDisp_Set)() IsNot Nothing
                       Shown(Of SubDisp_Set)().BtnCopy.PerformClick()
                       Dim cp As SubDisp_Copy = Nothing
-                      Yield Function()
-                                cp = Shown(Of SubDisp_Copy)()
-                                Return cp IsNot Nothing
-                            End Function
+                      Yield Opened(Of SubDisp_Copy)(Sub(f) cp = f)
                       cp.CmbCH.SelectedIndex = 0
                       cp.CmbCH2.SelectedIndex = 1
                       Later(Function() Answer("Yes"))
@@ -182,10 +167,7 @@ Public Class SetTest
                       ACxPass = "secret"
                       m.ParametersToolStripMenuItem.PerformClick()
                       Dim p As SubDisp_Pass = Nothing
-                      Yield Function()
-                                p = Shown(Of SubDisp_Pass)()
-                                Return p IsNot Nothing
-                            End Function
+                      Yield Opened(Of SubDisp_Pass)(Sub(f) p = f)
                       p.TxtPass.Text = "wrong"
                       Dim told As Boolean
                       Later(Function()

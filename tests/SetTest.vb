@@ -20,6 +20,24 @@ Public Class SetTest
         Throw New ArgumentException("no row " & Row)
     End Sub
 
+    ' Saves to file with save, runs between, then loads the file with load, answering their dialogs.
+    Private Shared Iterator Function SaveThenLoad(ByVal save As Button, ByVal load As Button, ByVal file As String, ByVal between As Action) As IEnumerable(Of Func(Of Boolean))
+        Later(Function() PickFile(file))
+        Later(Function() Answer("OK"))
+        save.PerformClick()
+        Yield Function() IO.File.Exists(file)
+        between()
+        Later(Function() Answer("Yes"))
+        Later(Function() PickFile(file))
+        Dim loaded As Boolean
+        Later(Function()
+                  loaded = Answer("OK")
+                  Return loaded
+              End Function)
+        load.PerformClick()
+        Yield Function() loaded
+    End Function
+
     <Fact>
     Public Sub OptionAndTypedSettingsReachTheUnit()
         Controller.Units(1).Registers(&HB0) = 0
@@ -82,20 +100,9 @@ Public Class SetTest
                       Dim ls As SubDisp_LoadSave = Nothing
                       Yield Opened(Of SubDisp_LoadSave)(Sub(f) ls = f)
                       ls.CmbCH.SelectedIndex = 0
-                      Later(Function() PickFile(file))
-                      Later(Function() Answer("OK"))
-                      ls.BtnSave.PerformClick()
-                      Yield Function() IO.File.Exists(file)
-                      ls.CmbCH.SelectedIndex = 1
-                      Later(Function() Answer("Yes"))
-                      Later(Function() PickFile(file))
-                      Dim loaded As Boolean
-                      Later(Function()
-                                loaded = Answer("OK")
-                                Return loaded
-                            End Function)
-                      ls.BtnLoad.PerformClick()
-                      Yield Function() loaded
+                      For Each c As Func(Of Boolean) In SaveThenLoad(ls.BtnSave, ls.BtnLoad, file, Sub() ls.CmbCH.SelectedIndex = 1)
+                          Yield c
+                      Next
                   End Function)
         Assert.Equal(777, Controller.Units(1).Registers(&H1110))
         DeleteAppFile("Setdata/test.tdf")
@@ -114,21 +121,13 @@ Public Class SetTest
                       Shown(Of SubDisp_Set)().BtnAllLoadSave.PerformClick()
                       Dim all As SubDisp_AllLoadSave = Nothing
                       Yield Opened(Of SubDisp_AllLoadSave)(Sub(f) all = f)
-                      Later(Function() PickFile(file))
-                      Later(Function() Answer("OK"))
-                      all.BtnSave.PerformClick()
-                      Yield Function() IO.File.Exists(file)
-                      Controller.Units(0).Registers(&H1112) = 0
-                      Controller.Units(1).Registers(&H1112) = 0
-                      Later(Function() Answer("Yes"))
-                      Later(Function() PickFile(file))
-                      Dim loaded As Boolean
-                      Later(Function()
-                                loaded = Answer("OK")
-                                Return loaded
-                            End Function)
-                      all.BtnLoad.PerformClick()
-                      Yield Function() loaded
+                      For Each c As Func(Of Boolean) In SaveThenLoad(all.BtnSave, all.BtnLoad, file,
+                                                                      Sub()
+                                                                          Controller.Units(0).Registers(&H1112) = 0
+                                                                          Controller.Units(1).Registers(&H1112) = 0
+                                                                      End Sub)
+                          Yield c
+                      Next
                   End Function)
         Assert.Equal(444, Controller.Units(0).Registers(&H1112))
         Assert.Equal(333, Controller.Units(1).Registers(&H1112))

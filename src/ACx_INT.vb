@@ -1246,17 +1246,7 @@ Module ACx_INT
                 Chart_Synchro2 = 0
 
                 ' A missing chart file is recreated with the defaults in the order read above.
-                FileID = FreeFile()
-                FileOpen(FileID, DataFile1, OpenMode.Output)
-
-                Write(FileID, Chart_Xmode)
-                Write(FileID, Chart_Xtime)
-                Write(FileID, Chart_YSH)
-                Write(FileID, Chart_YSL)
-                Write(FileID, Chart_Y)
-                Write(FileID, Chart_Synchro)
-                Write(FileID, Chart_Synchro2)
-                FileClose(FileID)
+                ChartSave()
             End If
 
             i = 0
@@ -1947,6 +1937,24 @@ ErrHandler: 'User-defined error handler
                 SetData(DevNo, com) = Val("&H" & ACxCom.GetNData(res, 1))
         End Select
 
+    End Sub
+
+    ''' <summary>
+    ''' ChartSave writes the seven chart settings to DataFile1 (ACDRChart.txt) in the order Main
+    ''' reads them; demo mode writes nothing.
+    ''' </summary>
+    Public Sub ChartSave()
+        If Demoflg = True Then Exit Sub
+        Dim FileID As Integer = FreeFile()
+        FileOpen(FileID, DataFile1, OpenMode.Output)
+        Write(FileID, Chart_Xmode)
+        Write(FileID, Chart_Xtime)
+        Write(FileID, Chart_YSH)
+        Write(FileID, Chart_YSL)
+        Write(FileID, Chart_Y)
+        Write(FileID, Chart_Synchro)
+        Write(FileID, Chart_Synchro2)
+        FileClose(FileID)
     End Sub
 
     ''' <summary>

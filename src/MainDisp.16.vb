@@ -691,21 +691,6 @@ Partial Public Class MainDisp
         End If
         PictureBox1.Invalidate()
     End Sub
-
-    ''' <summary>ACDRChart.txt: the seven chart settings in the order Main reads them.</summary>
-    Private Sub ChartSave()
-        If Demoflg = True Then Exit Sub
-        Dim FileID As Integer = FreeFile()
-        FileOpen(FileID, DataFile1, OpenMode.Output)
-        Write(FileID, Chart_Xmode)
-        Write(FileID, Chart_Xtime)
-        Write(FileID, Chart_YSH)
-        Write(FileID, Chart_YSL)
-        Write(FileID, Chart_Y)
-        Write(FileID, Chart_Synchro)
-        Write(FileID, Chart_Synchro2)
-        FileClose(FileID)
-    End Sub
 #End Region
 
 End Class

@@ -41,6 +41,7 @@ Public Class ChartTest
                   End Function)
         Assert.Equal(before + 1, IO.Directory.GetFiles(AppFile("Logging")).Length)
         DeleteAppFile(ChartPVFile)
+        DeleteAppFile(DataFile1)
     End Sub
 
     <Fact>
@@ -60,6 +61,7 @@ Public Class ChartTest
                       Assert.Equal(3 * 700 / 27000, PVX2(0, 1), 4)
                   End Function)
         DeleteAppFile(ChartPVFile)
+        DeleteAppFile(DataFile1)
     End Sub
 
     <Fact>

@@ -709,6 +709,7 @@ Partial Public Class MainDisp
                 End If
             End With
         Next
+        DataGridView1.Invalidate()
         Exit Sub
 STOP_MAINDISP1:
         ' Resume Next continues at the statement after the one that failed. It stays inside the

@@ -157,6 +157,7 @@ Public Class SubDisp_Set
             Case 12, 21, 24, 32, 37, 40 To 48, 51, 54, 57, 60, 63, 64, 65, 68, 76, 77, 78, 80, 84, 87, 88, 91, 92, 93, 96, 99, 100, 102, 103, 358
                 SetData2(SelCh3, SetNo) = SetData(SelCh3, SetNo)
                 SelectDisp.ShowDialog()
+                SelectDisp.Dispose()
                 Exit Sub
         End Select
 

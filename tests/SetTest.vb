@@ -38,9 +38,21 @@ Public Class SetTest
         Yield Function() loaded
     End Function
 
+    ' Picks option c of the shown SelectDisp as a user does, by the button at its place, and OK.
+    Private Shared Function Pick(ByVal c As Integer) As Func(Of Boolean)
+        Return Function()
+                   Dim sd As SelectDisp = Shown(Of SelectDisp)()
+                   If sd Is Nothing Then Return False
+                   CType(sd.GetChildAtPoint(New Drawing.Point(30, c * 22 + 48)), RadioButton).Checked = True
+                   sd.Button1.PerformClick()
+                   Return True
+               End Function
+    End Function
+
     <Fact>
     Public Sub OptionAndTypedSettingsReachTheUnit()
         Controller.Units(1).Registers(&HB0) = 0
+        Controller.Units(1).Registers(&H70) = 0
         Controller.Units(1).Registers(&H34) = 0
         StartWith({0, 1}, False,
                   Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
@@ -48,15 +60,12 @@ Public Class SetTest
                       Dim s As SubDisp_Set = Nothing
                       Yield Opened(Of SubDisp_Set)(Sub(f) s = f)
                       s.CmbCH.SelectedIndex = 1
-                      Later(Function()
-                                Dim sd As SelectDisp = Shown(Of SelectDisp)()
-                                If sd Is Nothing Then Return False
-                                sd.MyRadioButtones(2).Checked = True
-                                sd.Button1.PerformClick()
-                                Return True
-                            End Function)
+                      Later(Pick(2))
                       Activate(s, 84)
                       Yield Function() Controller.Units(1).Registers(&HB0) = 2
+                      Later(Pick(1))
+                      Activate(s, 60)
+                      Yield Function() Controller.Units(1).Registers(&H70) = 1
                       Later(Function() Typed("2.5"))
                       Activate(s, 25)
                       Yield Function() Controller.Units(1).Registers(&H34) = 25

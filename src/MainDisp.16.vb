@@ -504,7 +504,7 @@ Partial Public Class MainDisp
 
                 ' If the timer is already running for a trace, the chart is not cleared and its
                 ' timing is left alone. If neither synchro box is checked, the timer is enabled
-                ' without clearing the chart or calling Next_time_make.
+                ' without clearing the chart; Next_time_make sets its interval either way.
                 If TimerChart.Enabled = False Then
                     If CkbSynchro.Checked = True Or CkbSynchro2.Checked = True Then
                         g.Clear(Color.White)
@@ -522,8 +522,8 @@ Partial Public Class MainDisp
                         Next
                         Xcount = 0
                         Dotcount = 0
-                        Next_time_make()
                     End If
+                    Next_time_make()
                     TimerChart.Enabled = True
                 End If
             Else
@@ -588,12 +588,14 @@ Partial Public Class MainDisp
         TraceBtnflg = True
         TraceSet()
         TraceBtnflg = False
+        If (TraceStartflg And Chart_Synchro = 1 And Not LogStartflg) Or (Not TraceStartflg And Chart_Synchro2 = 1 And LogStartflg) Then LoggingSet()
     End Sub
 
     Private Sub CmdLogging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdLogging.Click
         LogBtnflg = True
         LoggingSet()
         LogBtnflg = False
+        If (LogStartflg And Chart_Synchro = 1 And Not TraceStartflg) Or (Not LogStartflg And Chart_Synchro2 = 1 And TraceStartflg) Then TraceSet()
     End Sub
 
     Private Sub CkbSynchro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkbSynchro.Click, CkbSynchro2.Click
@@ -680,7 +682,6 @@ Partial Public Class MainDisp
                 Check(SelCh) = 0
             End If
         End Using
-        CType(sender, Button).BackColor = If(Check(SelCh) = 1, Pens(SelCh), SystemColors.Control)
         If Demoflg = False Then
             Dim FileID As Integer = FreeFile()
             FileOpen(FileID, FileName, OpenMode.Output)

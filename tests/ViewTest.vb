@@ -4,6 +4,17 @@ Imports ShinkoComm_V100
 
 Public Class ViewTest
 
+    ' The colour that the screen shows at the middle of a cell of the table.
+    Private Shared Function OnScreen(ByVal grid As DataGridView, ByVal row As Integer, ByVal col As Integer) As Integer
+        Dim r As Drawing.Rectangle = grid.RectangleToScreen(grid.GetCellDisplayRectangle(col, row, True))
+        Using b As New Drawing.Bitmap(1, 1)
+            Using g As Drawing.Graphics = Drawing.Graphics.FromImage(b)
+                g.CopyFromScreen(r.X + r.Width \ 2, r.Y + r.Height \ 2, 0, 0, New Drawing.Size(1, 1))
+            End Using
+            Return b.GetPixel(0, 0).ToArgb()
+        End Using
+    End Function
+
     <Fact>
     Public Sub MonitorShowsEachPageOfUnits()
         Controller.Units(25) = New Controller
@@ -18,6 +29,10 @@ Public Class ViewTest
                           Yield Function() m.DataGridView1.Rows(2).Cells(2).Value = "102"
                           Assert.Equal("100", m.DataGridView1.Rows(0).Cells(2).Value)
                           Assert.Equal("", m.DataGridView1.Rows(3).Cells(0).Value)
+                          Controller.Units(0).Registers(&HA06) = &H4
+                          Yield Function() OnScreen(m.DataGridView1, 0, 8) = m.DataGridView1.Rows(0).Cells(8).Style.BackColor.ToArgb() AndAlso OnScreen(m.DataGridView1, 0, 8) <> Drawing.Color.White.ToArgb()
+                          Controller.Units(0).Registers(&HA06) = 0
+                          Yield Function() OnScreen(m.DataGridView1, 0, 8) = Drawing.Color.White.ToArgb()
                           m.RadioButton2.PerformClick()
                           Yield Function() m.BarGraph3.Visible AndAlso m.BarGraph3.LCrtVal.Text = "102"
                           Assert.Equal("00", m.BarGraph1.GroupBox1.Text)

@@ -1281,6 +1281,7 @@ Module ACx_INT
         For i = 1 To AdrNo
             Input(FileID, inifile_data(i))
         Next
+        FileClose(FileID)
 
         ' Colours are converted again here because the demo branch above sets the integer colours
         ' without converting them.
@@ -2858,6 +2859,7 @@ ErrHandler: 'User-defined error handler
                     Beep()
                     Exit Sub
                 End If
+                SetData(DevNo, SetNo) = SetData2(DevNo, SetNo)
             ' An empty reply means nothing came back within the timeout; the edit is undone and
             ' msg492 is shown in red.
             Case ""

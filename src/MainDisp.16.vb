@@ -93,7 +93,9 @@ Partial Public Class MainDisp
                                 ' A segment whose Dotcount_flg1 entry is True is skipped, leaving
                                 ' a gap in the line.
                                 If Dotcount_flg1(cnt, nn) = False Then
-                                    e.Graphics.DrawLine(New Pen(PVco(cnt)), PVX1(cnt, nn - 1), PVY1(cnt, nn - 1), PVX2(cnt, nn), PVY2(cnt, nn))
+                                    Using p As New Pen(PVco(cnt))
+                                        e.Graphics.DrawLine(p, PVX1(cnt, nn - 1), PVY1(cnt, nn - 1), PVX2(cnt, nn), PVY2(cnt, nn))
+                                    End Using
                                 End If
                             End If
                         Next
@@ -145,7 +147,9 @@ Partial Public Class MainDisp
                             If Not nn = 0 Then
                                 '再始動を除外する
                                 If Dotcount_flg2(cnt, nn) = False Then
-                                    e.Graphics.DrawLine(New Pen(SVco(cnt)), SVX1(cnt, nn - 1), SVY1(cnt, nn - 1), SVX2(cnt, nn), SVY2(cnt, nn))
+                                    Using p As New Pen(SVco(cnt))
+                                        e.Graphics.DrawLine(p, SVX1(cnt, nn - 1), SVY1(cnt, nn - 1), SVX2(cnt, nn), SVY2(cnt, nn))
+                                    End Using
                                 End If
                             End If
                         Next
@@ -198,7 +202,9 @@ Partial Public Class MainDisp
                         For nn = 0 To Dotcount
                             If Not nn = 0 Then
                                 If Dotcount_flg3(cnt, nn) = False Then
-                                    e.Graphics.DrawLine(New Pen(MVco(cnt)), MVX1(cnt, nn - 1), MVY1(cnt, nn - 1), MVX2(cnt, nn), MVY2(cnt, nn))
+                                    Using p As New Pen(MVco(cnt))
+                                        e.Graphics.DrawLine(p, MVX1(cnt, nn - 1), MVY1(cnt, nn - 1), MVX2(cnt, nn), MVY2(cnt, nn))
+                                    End Using
                                 End If
                             End If
                         Next
@@ -250,7 +256,9 @@ Partial Public Class MainDisp
                                 If Dotcount_flg4(cnt, nn) = False Then
                                     ' The second MV series keeps start points in MVX3/MVY3 and end
                                     ' points in MVX4/MVY4, with its own Dotcount_flg4 gaps.
-                                    e.Graphics.DrawLine(New Pen(MV2co(cnt)), MVX3(cnt, nn - 1), MVY3(cnt, nn - 1), MVX4(cnt, nn), MVY4(cnt, nn))
+                                    Using p As New Pen(MV2co(cnt))
+                                        e.Graphics.DrawLine(p, MVX3(cnt, nn - 1), MVY3(cnt, nn - 1), MVX4(cnt, nn), MVY4(cnt, nn))
+                                    End Using
 
                                 End If
                             End If
@@ -282,31 +290,40 @@ Partial Public Class MainDisp
                     If Not nn = 0 Then
                         If PVCheck(cnt) = 1 And restartflg1 = False Then
                             If Dotcount_flg1(cnt, nn) = False Then
-                                e.Graphics.DrawLine(New Pen(PVco(cnt)), PVX1(cnt, nn - 1), PVY1(cnt, nn - 1), PVX2(cnt, nn), PVY2(cnt, nn))
+                                Using p As New Pen(PVco(cnt))
+                                    e.Graphics.DrawLine(p, PVX1(cnt, nn - 1), PVY1(cnt, nn - 1), PVX2(cnt, nn), PVY2(cnt, nn))
+                                End Using
                             End If
                         End If
 
                         If SVCheck(cnt) = 1 And restartflg2 = False Then
                             If Dotcount_flg2(cnt, nn) = False Then
-                                e.Graphics.DrawLine(New Pen(SVco(cnt)), SVX1(cnt, nn - 1), SVY1(cnt, nn - 1), SVX2(cnt, nn), SVY2(cnt, nn))
+                                Using p As New Pen(SVco(cnt))
+                                    e.Graphics.DrawLine(p, SVX1(cnt, nn - 1), SVY1(cnt, nn - 1), SVX2(cnt, nn), SVY2(cnt, nn))
+                                End Using
                             End If
                         End If
 
                         If MVCheck(cnt) = 1 And restartflg3 = False Then
                             If Dotcount_flg3(cnt, nn) = False Then
-                                e.Graphics.DrawLine(New Pen(MVco(cnt)), MVX1(cnt, nn - 1), MVY1(cnt, nn - 1), MVX2(cnt, nn), MVY2(cnt, nn))
+                                Using p As New Pen(MVco(cnt))
+                                    e.Graphics.DrawLine(p, MVX1(cnt, nn - 1), MVY1(cnt, nn - 1), MVX2(cnt, nn), MVY2(cnt, nn))
+                                End Using
                             End If
                         End If
 
                         If MV2Check(cnt) = 1 And restartflg4 = False Then
                             If Dotcount_flg4(cnt, nn) = False Then
-                                e.Graphics.DrawLine(New Pen(MV2co(cnt)), MVX3(cnt, nn - 1), MVY3(cnt, nn - 1), MVX4(cnt, nn), MVY4(cnt, nn))
+                                Using p As New Pen(MV2co(cnt))
+                                    e.Graphics.DrawLine(p, MVX3(cnt, nn - 1), MVY3(cnt, nn - 1), MVX4(cnt, nn), MVY4(cnt, nn))
+                                End Using
                             End If
                         End If
                     End If
                 Next
             Next
         End If
+        g.Dispose()
     End Sub
 #End Region
 
@@ -430,6 +447,7 @@ Partial Public Class MainDisp
             End If
         End If
 
+        g.Dispose()
     End Sub
 #End Region
 
@@ -546,6 +564,7 @@ Partial Public Class MainDisp
                 End If
             End If
         End If
+        g.Dispose()
     End Sub
 #End Region
 

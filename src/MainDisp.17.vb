@@ -12,6 +12,7 @@ Partial Public Class MainDisp
     Public Sub Trace()
         Dim ix As Integer
         Dim gr As Graphics
+        Dim pn As Pen = Nothing
 
         ' Lines drawn on a CreateGraphics surface are not kept, so a repaint of the picture box
         ' erases them. The smoothing mode is set on each call because gr is new each time.
@@ -69,7 +70,9 @@ Partial Public Class MainDisp
                                 ' marks this dot as skipped. The point is still stored, so drawing
                                 ' resumes from it.
                                 If Power_flg(ix) = False Then
-                                    gr.DrawLine(New Pen(PVco(ix)), PVX1(ix, Dotcount - 1), PVY1(ix, Dotcount - 1), PVX2(ix, Dotcount), PVY2(ix, Dotcount))
+                                    pn = New Pen(PVco(ix))
+                                    gr.DrawLine(pn, PVX1(ix, Dotcount - 1), PVY1(ix, Dotcount - 1), PVX2(ix, Dotcount), PVY2(ix, Dotcount))
+                                    pn.Dispose()
                                     Dotcount_flg1(ix, Dotcount) = False
                                 Else
                                     Dotcount_flg1(ix, Dotcount) = True
@@ -123,7 +126,9 @@ Partial Public Class MainDisp
                             SVY2(ix, Dotcount) = Ydot2      'Ｙ２座標
                             If Dotcount <> 0 Then   '初期化以外
                                 If Power_flg(ix) = False Then
-                                    gr.DrawLine(New Pen(SVco(ix)), SVX1(ix, Dotcount - 1), SVY1(ix, Dotcount - 1), SVX2(ix, Dotcount), SVY2(ix, Dotcount))
+                                    pn = New Pen(SVco(ix))
+                                    gr.DrawLine(pn, SVX1(ix, Dotcount - 1), SVY1(ix, Dotcount - 1), SVX2(ix, Dotcount), SVY2(ix, Dotcount))
+                                    pn.Dispose()
                                     Dotcount_flg2(ix, Dotcount) = False
                                 Else
                                     Dotcount_flg2(ix, Dotcount) = True
@@ -174,7 +179,9 @@ Partial Public Class MainDisp
                             MVY2(ix, Dotcount) = Ydot3      'Ｙ２座標
                             If Dotcount <> 0 Then   '初期化以外
                                 If Power_flg(ix) = False Then
-                                    gr.DrawLine(New Pen(MVco(ix)), MVX1(ix, Dotcount - 1), MVY1(ix, Dotcount - 1), MVX2(ix, Dotcount), MVY2(ix, Dotcount))
+                                    pn = New Pen(MVco(ix))
+                                    gr.DrawLine(pn, MVX1(ix, Dotcount - 1), MVY1(ix, Dotcount - 1), MVX2(ix, Dotcount), MVY2(ix, Dotcount))
+                                    pn.Dispose()
                                     Dotcount_flg3(ix, Dotcount) = False
                                 Else
                                     Dotcount_flg3(ix, Dotcount) = True
@@ -224,7 +231,9 @@ Partial Public Class MainDisp
                                     ' MV2 keeps its previous point in MVX3/MVY3 and its current
                                     ' point in MVX4/MVY4, unlike the X1/X2 pairs of the other
                                     ' series.
-                                    gr.DrawLine(New Pen(MV2co(ix)), MVX3(ix, Dotcount - 1), MVY3(ix, Dotcount - 1), MVX4(ix, Dotcount), MVY4(ix, Dotcount))
+                                    pn = New Pen(MV2co(ix))
+                                    gr.DrawLine(pn, MVX3(ix, Dotcount - 1), MVY3(ix, Dotcount - 1), MVX4(ix, Dotcount), MVY4(ix, Dotcount))
+                                    pn.Dispose()
                                     Dotcount_flg4(ix, Dotcount) = False
                                 Else
                                     Dotcount_flg4(ix, Dotcount) = True
@@ -262,6 +271,7 @@ Partial Public Class MainDisp
                 LoggingSet() 'ｵｰﾄログｽﾀｰﾄ
             End If
         End If
+        gr.Dispose()
         Exit Sub
 
 ' LogErrflg stays set while the message box is open. MsgBox runs a modal loop, so if Trace is
@@ -283,6 +293,8 @@ tr_proc_err:
                 LogErrflg = False
             End If
         End If
+        If pn IsNot Nothing Then pn.Dispose()
+        gr.Dispose()
 
     End Sub
 

@@ -268,6 +268,7 @@ Partial Public Class MainDisp
         End If
         ' Cleared on success, so the next failure can report again.
         ACx_INT.LogErrflg = False
+        GP.Dispose()
         Exit Sub
 
 Error_Renamed:
@@ -288,6 +289,8 @@ Error_Renamed:
                 ACx_INT.LogErrflg = False
             End If
         End If
+        If TRACECnt <> 0 Then FileClose(TRACECnt)
+        GP.Dispose()
     End Sub
 
     '****************************************************************************

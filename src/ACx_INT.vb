@@ -749,7 +749,7 @@ Module ACx_INT
     Public SetChanel As Integer
     Public historyname As String
 
-    Public ATflg As Boolean
+    Public ATflg(95) As Boolean
     Public datachangeflg As Boolean          '変化スイッチに関連するフラグ
     Public DevFlg As Boolean                 'デバイス設定の開始設定のときTrue
 

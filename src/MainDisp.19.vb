@@ -26,12 +26,12 @@ Partial Public Class MainDisp
         ' Falling edge of bit &H2000: the device has left autotuning, so the local EVT5 setting is
         ' cleared to match the device, and CommState 6 is raised.
         If (MonSTATUS1(DevNo) And &H2000) = &H2000 Then
-            If ATflg = False Then
-                ATflg = True
+            If ATflg(DevNo) = False Then
+                ATflg(DevNo) = True
             End If
         Else
-            If ATflg = True Then
-                ATflg = False
+            If ATflg(DevNo) = True Then
+                ATflg(DevNo) = False
                 CommState = 6
                 If SetData(DevNo, EVT5) = 1 Then
                     SetData(DevNo, EVT5) = 0
@@ -69,7 +69,7 @@ Partial Public Class MainDisp
         End If
         ' The same check feeds SubDisp_Set through a separate flag, Programflg2, so each form
         ' tracks its own last shown state.
-        If SelCh2 = DevNo Or SelCh3 = DevNo Then
+        If SelCh3 = DevNo Then
             If (MonSTATUS2(DevNo) And &H1000) = &H1000 Then
                 If (MonSTATUS2(DevNo) And &H2000) = &H2000 Then
                     If Programflg2 = False Then
@@ -505,7 +505,9 @@ Partial Public Class MainDisp
             End If
         Else
             ' Not yet due; clearing timeflg1 lets the next exact match run.
+            ' A due time ahead of nowtime lies in the current day.
             timeflg1 = False
+            timeflg2 = False
             Exit Sub
         End If
         If TraceStartflg = True Then

@@ -422,7 +422,7 @@ Public Class SelectDisp
                 ' when the value is 0, and set otherwise.
                 If SetData(SelCh3, 12) = 0 Then
                     '再生手動'
-                    ATflg = False
+                    ATflg(SelCh3) = False
                     MonSTATUS1(SelCh3) = MonSTATUS1(SelCh3) And &HDFFFS
                 Else
                     '手動時のAT状態を記録'

@@ -72,7 +72,9 @@ Partial Public Class MainDisp
                     Else
                         Beep()
                         Beep()
+                        Timer1.Enabled = False
                         TempSt2 = MsgBox(My.Resources.msg016 + Str(ACx_INT.ReDevNo) + My.Resources.msg013, MsgBoxStyle.OkOnly, My.Resources.msg007)
+                        Timer1.Enabled = True
                         ACx_INT.Devicechk(ACx_INT.ReDevNo) = -1
                     End If
                 ElseIf ACx_INT.RD_PRS_number = 0 Then
@@ -84,7 +86,9 @@ Partial Public Class MainDisp
                         ACx_INT.Devicechk(ACx_INT.ReDevNo) = 0
                     End If
                 Else : Beep() : Beep()
+                    Timer1.Enabled = False
                     TempSt2 = MsgBox(My.Resources.msg016 + Str(ACx_INT.ReDevNo) + My.Resources.msg014, MsgBoxStyle.OkOnly, My.Resources.msg007)
+                    Timer1.Enabled = True
                     ACx_INT.Devicechk(ACx_INT.ReDevNo) = -1
                 End If
 

@@ -88,8 +88,8 @@ Partial Public Class MainDisp
 
             Case 10         '力役率
                 If MonSTATUS2(DevNo) And &H800 Then
-                    ' This setting is read for SelCh, not for DevNo.
-                    If SetData(SelCh, 100) = 1 Then
+                    ' This setting is read for DevNo, the polled device.
+                    If SetData(DevNo, 100) = 1 Then
                         '上位通信時RUN画面移動量
                         cmdno = 109
                         ReadComNo = Mid(CommandNo(cmdno), 5, 4)
@@ -466,10 +466,10 @@ Partial Public Class MainDisp
                                 TimeUnit = " S"
                             End If
 
-                            ' Above 60 the value is split into two parts. For example, 125 gives
-                            ' 125 \ 60 = 2 and 125 Mod 60 = 5, shown as "2:05". Values of 60 or
-                            ' less are shown as 00:ss, so 7 becomes "00:07".
-                            If MonTIME(i) > 60 Then
+                            ' At 60 or above the value is split into two parts. For example, 125 gives
+                            ' 125 \ 60 = 2 and 125 Mod 60 = 5, shown as "2:05". Values below
+                            ' 60 are shown as 00:ss, so 7 becomes "00:07".
+                            If MonTIME(i) >= 60 Then
                                 ReadTime1 = MonTIME(i) \ 60
                                 ReadTime2 = MonTIME(i) Mod 60
 

@@ -20,7 +20,7 @@ Partial Public Class MainDisp
 
         For i = (20 * tabNo2) + 0 To 19 + (20 * tabNo2)
 
-            ' Any failing statement, such as CInt on non-numeric text, is skipped and the refresh
+            ' Any failing statement is skipped and the refresh
             ' carries on with the next statement.
             On Error GoTo ERR_1
 
@@ -53,6 +53,7 @@ Partial Public Class MainDisp
                         If (ACx_INT.MonSTATUS1(i) And 512) <> 512 And (ACx_INT.MonSTATUS1(i) And 1024) <> 1024 Then
                             BarGraphArray(ch).LCrtVal.Text = ACx_INT.MakeTextdata(i, 109)
 
+                            If IsNumeric(ACx_INT.MakeTextdata(i, 109)) And IsNumeric(BarGraphArray(ch).LMax.Text) And IsNumeric(BarGraphArray(ch).LMin.Text) Then
                             'モニタバーのサイズと位置 Newスタイル2004/01/31
                             CrtData = CInt(ACx_INT.MakeTextdata(i, 109))
                             PVHi = CInt(BarGraphArray(ch).LMax.Text)
@@ -72,6 +73,10 @@ Partial Public Class MainDisp
                             ' from the bottom of LBack. In the example Setloc is 90 and the top
                             ' sits at y = 104.
                             BarGraphArray(ch).LBar.Location = New System.Drawing.Point(10 + 0, 5 + 9 + Setloc)
+                            Else
+                                BarGraphArray(ch).LBar.Size = New System.Drawing.Point(24, 0)
+                                BarGraphArray(ch).LBar.Location = New System.Drawing.Point(10 + 0, 15)
+                            End If
 
                         End If
 

@@ -72,8 +72,8 @@ Partial Class MainDisp
 
             ' MonTIME is split into a quotient and remainder by 60 with the remainder zero-padded
             ' and the first part not padded, e.g. 125 gives "2:05" and 725 gives "12:05"; values
-            ' up to 60 use the "00:" prefix, e.g. 7 gives "00:07".
-            If MonTIME(SelCh) > 60 Then
+            ' below 60 use the "00:" prefix, e.g. 7 gives "00:07".
+            If MonTIME(SelCh) >= 60 Then
                 ReadTime1 = MonTIME(SelCh) \ 60
                 ReadTime2 = MonTIME(SelCh) Mod 60
                 If ReadTime2 < 10 Then

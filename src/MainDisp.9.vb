@@ -236,10 +236,10 @@ Partial Public Class MainDisp
                 Lbl_105.Visible = True
                 Lbl_106.Visible = False
                 Lbl_107.Visible = False
-                ' This sets Lbl_Set358 a second time, now from ACx_Version(DevNo). Because it runs
+                ' This sets Lbl_Set358 a second time, again from ACx_Version(SelCh3). Because it runs
                 ' after the SelCh3 check above, it decides the label's final state whenever
                 ' SetData(DevNo, 103) is 0.
-                If ACx_Version(DevNo) >= 3 Then
+                If ACx_Version(SelCh3) >= 3 Then
                     Lbl_Set358.Visible = True
                     Lbl_358.Visible = True
                 Else

@@ -495,7 +495,6 @@ Public Class SelectDisp
                 SetData(SelCh3, 1) = 0
                 MonSV(SelCh3) = 0
                 SetData(SelCh3, 2) = 0
-                SetData(SelCh3, 3) = 0
                 SetData(SelCh3, 4) = 0
                 SetData(SelCh3, 5) = 0
                 SetData(SelCh3, 6) = 0

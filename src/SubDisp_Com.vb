@@ -140,7 +140,7 @@ Public Class SubDisp_Com
                 Case "4000"
                     CmbTimeout.SelectedIndex = 13
                 Case Else
-                    CmbTimeout.SelectedIndex = 0        '初期値
+                    CmbTimeout.SelectedIndex = 3        '初期値
             End Select
 
             '「Comm.ini」"SEND"項目からのレジストリー取得処理（Send変数に格納処理）

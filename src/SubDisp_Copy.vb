@@ -285,7 +285,7 @@ ReadParaErr:
                 ' Addresses 108 to 122 are never written, even where they were read.
                 Case 108
                 Case 109, 110, 111, 112, 113, 114, 115, 116, 117, 118, 119, 120, 121, 122
-                Case 359
+                Case 358, 359
                     If ACx15A(DevNo) = 1 Then
                         CopyPara(ComNo)
                     End If

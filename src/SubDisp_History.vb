@@ -68,8 +68,9 @@ Public Class SubDisp_History
         ACx_INT.historyname = My.Application.Info.DirectoryPath & _
             "\History\"
         ' Date and time parts are not zero-padded.
-        ACx_INT.historyname = ACx_INT.historyname & Date.Now.Year & "_" & Date.Now.Month & "_" & Date.Now.Day
-        ACx_INT.historyname = ACx_INT.historyname & "_" & Date.Now.Hour & "_" & Date.Now.Minute & "_" & Date.Now.Second & ".txt"
+        Dim now_t As Date = Date.Now
+        ACx_INT.historyname = ACx_INT.historyname & now_t.Year & "_" & now_t.Month & "_" & now_t.Day
+        ACx_INT.historyname = ACx_INT.historyname & "_" & now_t.Hour & "_" & now_t.Minute & "_" & now_t.Second & ".txt"
 
     End Sub
 

@@ -212,6 +212,7 @@ Public Class SubDisp_LoadSave
                     BtnSave.Enabled = True
                     BtnCancel.Enabled = True
                 Catch ex As Exception
+                    If FNum <> 0 Then FileClose(FNum)
                     MsgBox(My.Resources.msg436 & vbCrLf & My.Resources.msg438, MsgBoxStyle.Critical, My.Resources.msg007)
                     BtnCancel.Enabled = True
                     BtnLoad.Enabled = True
@@ -390,6 +391,7 @@ Public Class SubDisp_LoadSave
                 BtnSave.Enabled = True
                 BtnCancel.Enabled = True
             Catch ex As Exception
+                If FNum <> "" Then FileClose(FNum)
                 MsgBox(My.Resources.msg435 & vbCrLf & My.Resources.msg437, MsgBoxStyle.Critical, My.Resources.msg007)
                 BtnCancel.Enabled = True
                 BtnLoad.Enabled = True

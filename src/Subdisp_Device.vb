@@ -198,7 +198,8 @@ Public Class SubDisp_Device
                         .Label12.Visible = False
                         .CmbCH.Visible = False
                         .CmbCH2.Visible = False
-                        SubDisp_Set.CmbCH.Visible = True
+                        SubDisp_Set.Label1.Visible = False
+                        SubDisp_Set.CmbCH.Visible = False
                         .GroupBox2.Visible = False
                         .TabControl3.Visible = False
                         .TabControl4.Visible = False

@@ -243,6 +243,7 @@ Public Class SubDisp_AllLoadSave
 
                 Catch ex As Exception
                     ' Error handling
+                    If Lord_i <> 0 Then FileClose(Lord_i)
                     MsgBox(My.Resources.msg436 & vbCrLf & My.Resources.msg438, MsgBoxStyle.Critical, My.Resources.msg007)      '  Data load error!
                     ' The buttons and forms are re-enabled and ReadDisp is closed so the screen is
                     ' not left locked after a failure.
@@ -437,6 +438,7 @@ Public Class SubDisp_AllLoadSave
                     BtnCancel.Enabled = True
                 End If
             Catch ex As Exception
+                If Devset <> "" Then FileClose(Devset)
                 MsgBox(My.Resources.msg435 & vbCrLf & My.Resources.msg437, MsgBoxStyle.Critical, My.Resources.msg007)      '  Data load error!
                 BtnLoad.Enabled = True
                 BtnSave.Enabled = True

@@ -15,6 +15,7 @@ Partial Public Class MainDisp
         Dim GP As System.Drawing.Graphics
         Dim PCnt As Integer
         Dim TRACECnt As Integer
+        Dim now_t As Date = DateTime.Now
 
         GP = PictureBox1.CreateGraphics()
 
@@ -91,8 +92,8 @@ Partial Public Class MainDisp
             Next
 
             '時間書き込み
-            Write(TRACECnt, DateTime.Now.ToShortDateString())
-            Write(TRACECnt, DateTime.Now.ToLongTimeString())
+            Write(TRACECnt, now_t.ToShortDateString())
+            Write(TRACECnt, now_t.ToLongTimeString())
 
             '計測データ書き込み
             For PCnt = 0 To 94
@@ -175,8 +176,8 @@ Partial Public Class MainDisp
             ' name set when the file was created.
             FileOpen(TRACECnt, LblLogging.Text, OpenMode.Append)
             '時間書き込み
-            Write(TRACECnt, DateTime.Now.ToShortDateString())
-            Write(TRACECnt, DateTime.Now.ToLongTimeString())
+            Write(TRACECnt, now_t.ToShortDateString())
+            Write(TRACECnt, now_t.ToLongTimeString())
 
             '計測データ書き込み
             For PCnt = 0 To 94
@@ -307,11 +308,12 @@ Error_Renamed:
         ' current second.
         ACx_INT.Nextadd = CInt(Val(Lbl_T2.Text))
 
-        ACx_INT.nowtim_H = System.DateTime.Now.Hour
+        Dim now_t As Date = DateTime.Now
+        ACx_INT.nowtim_H = now_t.Hour
         ACx_INT.nowtim_H = ACx_INT.nowtim_H * 3600
-        ACx_INT.nowtim_M = System.DateTime.Now.Minute
+        ACx_INT.nowtim_M = now_t.Minute
         ACx_INT.nowtim_M = ACx_INT.nowtim_M * 60
-        ACx_INT.nowtim_S = System.DateTime.Now.Second
+        ACx_INT.nowtim_S = now_t.Second
         ' The time is counted as seconds since midnight, for example 10:02:03 gives 36000 + 120 +
         ' 3 = 36123.
         ACx_INT.nowtime = ACx_INT.nowtim_H + ACx_INT.nowtim_M + ACx_INT.nowtim_S
@@ -347,10 +349,11 @@ Error_Renamed:
         SV_pass = My.Application.Info.DirectoryPath + "\Logging\"
         ' The parts are not zero-padded, so 9 o'clock gives "_9_", not "_09_". Names also do not
         ' sort by time as text.
-        SV_pass = SV_pass + CStr(DateTime.Now.Year) + "_" + CStr(DateTime.Now.Month) + "_" + CStr(DateTime.Now.Day)
+        Dim now_t As Date = DateTime.Now
+        SV_pass = SV_pass + CStr(now_t.Year) + "_" + CStr(now_t.Month) + "_" + CStr(now_t.Day)
         ' The name is unique only to the second. Two files created within one second share a name,
         ' and Output mode overwrites the first.
-        SV_pass = SV_pass + "_" + CStr(DateTime.Now.Hour) + "_" + CStr(DateTime.Now.Minute) + "_" + CStr(DateTime.Now.Second) + ".csv"
+        SV_pass = SV_pass + "_" + CStr(now_t.Hour) + "_" + CStr(now_t.Minute) + "_" + CStr(now_t.Second) + ".csv"
         Makelogname = SV_pass
 
         Return Makelogname

@@ -469,11 +469,12 @@ Partial Public Class MainDisp
     ''' (0–86399). Example: 10:05:30 gives 36000 + 300 + 30 = 36330.
     ''' </summary>
     Private Sub TimerChart_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerChart.Tick
-        nowtim_H = Date.Now.Hour
+        Dim now_t As Date = Date.Now
+        nowtim_H = now_t.Hour
         nowtim_H = nowtim_H * 3600
-        nowtim_M = Date.Now.Minute
+        nowtim_M = now_t.Minute
         nowtim_M = nowtim_M * 60
-        nowtim_S = Date.Now.Second
+        nowtim_S = now_t.Second
         nowtime = nowtim_H + nowtim_M + nowtim_S
         ' When the due second arrives, the next due time is set; timeflg1 keeps a second tick
         ' within the same second from running again if addtim still equals nowtime.

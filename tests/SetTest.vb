@@ -147,6 +147,7 @@ Public Class SetTest
     Public Sub CopyCopiesAUnitsSettingsToAnother()
         Controller.Units(0).Registers(&H1111) = 555
         Controller.Units(1).Registers(&H1111) = 0
+        Controller.Units(1).Registers(&HE5) = 7
         StartWith({0, 1}, False,
                   Iterator Function(m As MainDisp) As IEnumerable(Of Func(Of Boolean))
                       m.ParametersToolStripMenuItem.PerformClick()
@@ -166,6 +167,7 @@ Public Class SetTest
                       Yield Function() done
                   End Function)
         Assert.Equal(555, Controller.Units(1).Registers(&H1111))
+        Assert.Equal(7, Controller.Units(1).Registers(&HE5))
     End Sub
 
     <Fact>

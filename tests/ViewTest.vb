@@ -29,6 +29,12 @@ Public Class ViewTest
                           Yield Function() m.DataGridView1.Rows(2).Cells(2).Value = "102"
                           Assert.Equal("100", m.DataGridView1.Rows(0).Cells(2).Value)
                           Assert.Equal("", m.DataGridView1.Rows(3).Cells(0).Value)
+                          SetData(1, Com_0010) = 1
+                          Controller.Units(0).Registers(&HA06) = &H2000
+                          Yield Function() (MonSTATUS1(0) And &H2000) <> 0
+                          Controller.Units(1).Registers(&HA00) = 150
+                          Yield Function() m.DataGridView1.Rows(1).Cells(2).Value = "150"
+                          Assert.Equal(1S, SetData(1, Com_0010))
                           Controller.Units(0).Registers(&HA06) = &H4
                           Yield Function() OnScreen(m.DataGridView1, 0, 8) = m.DataGridView1.Rows(0).Cells(8).Style.BackColor.ToArgb() AndAlso OnScreen(m.DataGridView1, 0, 8) <> Drawing.Color.White.ToArgb()
                           Controller.Units(0).Registers(&HA06) = 0

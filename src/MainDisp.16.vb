@@ -17,7 +17,6 @@ Partial Public Class MainDisp
     '---------------------------------------------------------------------------------
     Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
         Dim cnt As Integer
-        Dim g As Graphics = PictureBox1.CreateGraphics()
         Dim Winscal As Integer
         Dim Winstp As Integer
         Dim Winlp As Integer
@@ -323,7 +322,6 @@ Partial Public Class MainDisp
                 Next
             Next
         End If
-        g.Dispose()
     End Sub
 #End Region
 

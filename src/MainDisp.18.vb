@@ -12,12 +12,9 @@ Partial Public Class MainDisp
     '****************************************************************************
     Sub Logging()
 
-        Dim GP As System.Drawing.Graphics
         Dim PCnt As Integer
         Dim TRACECnt As Integer
         Dim now_t As Date = DateTime.Now
-
-        GP = PictureBox1.CreateGraphics()
 
         'エラー時ジャンプ
         On Error GoTo Error_Renamed
@@ -269,7 +266,6 @@ Partial Public Class MainDisp
         End If
         ' Cleared on success, so the next failure can report again.
         ACx_INT.LogErrflg = False
-        GP.Dispose()
         Exit Sub
 
 Error_Renamed:
@@ -291,7 +287,6 @@ Error_Renamed:
             End If
         End If
         If TRACECnt <> 0 Then FileClose(TRACECnt)
-        GP.Dispose()
     End Sub
 
     '****************************************************************************

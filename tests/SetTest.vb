@@ -112,6 +112,18 @@ Public Class SetTest
                       For Each c As Func(Of Boolean) In SaveThenLoad(ls.BtnSave, ls.BtnLoad, file, Sub() ls.CmbCH.SelectedIndex = 1)
                           Yield c
                       Next
+                      DeleteAppFile("Setdata/test.tdf")
+                      IO.File.WriteAllText(file, "99999" & vbCrLf)
+                      Later(Function() Answer("Yes"))
+                      Later(Function() PickFile(file))
+                      Dim refused As Boolean
+                      Later(Function()
+                                refused = Answer("OK")
+                                Return refused
+                            End Function)
+                      ls.BtnLoad.PerformClick()
+                      Yield Function() refused
+                      IO.File.Open(file, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
                   End Function)
         Assert.Equal(777, Controller.Units(1).Registers(&H1110))
         DeleteAppFile("Setdata/test.tdf")

@@ -27,15 +27,22 @@ Public Class SetTest
         save.PerformClick()
         Yield Function() IO.File.Exists(file)
         between()
+        For Each c As Func(Of Boolean) In LoadFile(load, file)
+            Yield c
+        Next
+    End Function
+
+    ' Loads file with load, answering its question, the file dialog and the message that ends it.
+    Private Shared Iterator Function LoadFile(ByVal load As Button, ByVal file As String) As IEnumerable(Of Func(Of Boolean))
         Later(Function() Answer("Yes"))
         Later(Function() PickFile(file))
-        Dim loaded As Boolean
+        Dim answered As Boolean
         Later(Function()
-                  loaded = Answer("OK")
-                  Return loaded
+                  answered = Answer("OK")
+                  Return answered
               End Function)
         load.PerformClick()
-        Yield Function() loaded
+        Yield Function() answered
     End Function
 
     ' Picks option c of the shown SelectDisp as a user does, by the button at its place, and OK.
@@ -114,15 +121,9 @@ Public Class SetTest
                       Next
                       DeleteAppFile("Setdata/test.tdf")
                       IO.File.WriteAllText(file, "99999" & vbCrLf)
-                      Later(Function() Answer("Yes"))
-                      Later(Function() PickFile(file))
-                      Dim refused As Boolean
-                      Later(Function()
-                                refused = Answer("OK")
-                                Return refused
-                            End Function)
-                      ls.BtnLoad.PerformClick()
-                      Yield Function() refused
+                      For Each c As Func(Of Boolean) In LoadFile(ls.BtnLoad, file)
+                          Yield c
+                      Next
                       IO.File.Open(file, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
                   End Function)
         Assert.Equal(777, Controller.Units(1).Registers(&H1110))
